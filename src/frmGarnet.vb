@@ -1,0 +1,4 @@
+Partial Public Class frmGarnet
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class frmNoname
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblAl As System.Windows.Forms.Label
+    Friend WithEvents lblTi As System.Windows.Forms.Label
+    Friend WithEvents lblSi As System.Windows.Forms.Label
+    Friend WithEvents txtK As System.Windows.Forms.TextBox
+    Friend WithEvents txtNa As System.Windows.Forms.TextBox
+    Friend WithEvents txtCa As System.Windows.Forms.TextBox
+    Friend WithEvents txtMg As System.Windows.Forms.TextBox
+    Friend WithEvents txtMn As System.Windows.Forms.TextBox
+    Friend WithEvents txtFe As System.Windows.Forms.TextBox
+    Friend WithEvents txtFei As System.Windows.Forms.TextBox
+    Friend WithEvents txtCr As System.Windows.Forms.TextBox
+    Friend WithEvents txtAl As System.Windows.Forms.TextBox
+    Friend WithEvents txtTi As System.Windows.Forms.TextBox
+    Friend WithEvents txtSi As System.Windows.Forms.TextBox
+    Friend WithEvents lblOH As System.Windows.Forms.Label
+    Friend WithEvents txtOH As System.Windows.Forms.TextBox
+    Friend WithEvents lblOcalc As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnOk As System.Windows.Forms.Button
+    Friend WithEvents btnCalc As System.Windows.Forms.Button
+    Friend WithEvents txtOcalc As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblXca As System.Windows.Forms.Label
+    Friend WithEvents lblXmn As System.Windows.Forms.Label
+    Friend WithEvents lblXfe As System.Windows.Forms.Label
+    Friend WithEvents txtXca As System.Windows.Forms.TextBox
+    Friend WithEvents txtXmn As System.Windows.Forms.TextBox
+    Friend WithEvents txtXfe As System.Windows.Forms.TextBox
+    Friend WithEvents lblXmg As System.Windows.Forms.Label
+    Friend WithEvents txtXmg As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnGart As System.Windows.Forms.Button
+    Friend WithEvents btnMic As System.Windows.Forms.Button
+    Friend WithEvents btnFs As System.Windows.Forms.Button
+    Friend WithEvents btnPyr As System.Windows.Forms.Button
+    Friend WithEvents btnAmf As System.Windows.Forms.Button
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents lblAnlNo As System.Windows.Forms.Label
+    Friend WithEvents txtAnlNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblDescr2 As System.Windows.Forms.Label
+    Friend WithEvents txtDescr2 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblDescr1 As System.Windows.Forms.Label
+    Friend WithEvents txtDescr1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblSampNo As System.Windows.Forms.Label
+    Friend WithEvents txtSampNo As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents btnSetPrint As System.Windows.Forms.Button
+    Friend WithEvents btnPrevPrint As System.Windows.Forms.Button
+    Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents cbxSelect As System.Windows.Forms.CheckBox
+    Friend WithEvents btnDel As System.Windows.Forms.Button
+End Class
