@@ -31,8 +31,8 @@ Module DbGuide
     Public DbOld4 As String
     Public DbName As String
     Public Const CatApps As String = "CysaNix Aplications"
-    Public EmptBd As String = Application.StartupPath & "\emptydb.petmpl"
-    Public HlpPath As String = "file://" & Application.StartupPath & "\PetroExplorer.chm"
+    Public EmptBd As String = System.IO.Path.Combine(Application.StartupPath, "emptydb.petmpl")
+    Public HlpPath As String = "file://" & System.IO.Path.Combine(Application.StartupPath, "PetroExplorer.chm")
 
     ''' <summary>
     ''' The seven filters differ only in the SampType code, 1 to 7.

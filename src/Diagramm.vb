@@ -10,7 +10,7 @@ Module Diagramm
     ''' <summary>
     ''' The trailing backslash is needed because file names are appended directly.
     ''' </summary>
-    Public ImagePath As String = Application.StartupPath + "\images\"
+    Public ImagePath As String = System.IO.Path.Combine(Application.StartupPath, "images") & System.IO.Path.DirectorySeparatorChar
     Public picdiag As Image
     Public NameDgrm As String
     Public DgrInfo As String

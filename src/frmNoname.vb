@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports ADODB
-Partial Friend Class frmNoname
+Partial Public Class frmNoname
 	Inherits System.Windows.Forms.Form
 
 	Private components As System.ComponentModel.IContainer

@@ -1,66 +1,6 @@
 Partial Public Class frmPyr
     Inherits System.Windows.Forms.Form
 
-    '------- расчет общего содержания- коэффициенты нормированные
-    Public ti As Single
-    Public al As Single
-    Public cr As Single
-    Public fei As Single
-    Public feit As Single
-    Public feim As Single
-    Public fe As Single
-    Public mn As Single
-    Public mg As Single
-    Public ca As Single
-    Public na As Single
-    Public k As Single
-    '-- dop -------------
-    Public aliv As Single
-    Public alvi As Single
-
-    '--------расчет собственно минала
-    Public xmg As Single
-    Public xfe As Single
-    Public xmn As Single
-    Public xca As Single
-
-    '----------- в%
-    Public min1c As Single
-    Public min2c As Single
-    Public min3c As Single
-    Public min4c As Single
-    Public min5c As Single
-    Public min6c As Single
-    Public min7c As Single
-    Public min8c As Single
-    Public min9c As Single
-
-    Private tic As Single
-    Private alc As Single
-    Private crc As Single
-    Private feic As Single
-    Private fec As Single
-    Private mnc As Single
-    Private mgc As Single
-    Private cac As Single
-    Private nac As Single
-    Private kc As Single
-    Private summinc As Single
-
-    '---------сумма+дифференциальный коэф
-    Private dif As Single
-
-    Private enst As Single
-    Private fslt As Single
-    Private woll As Single
-    Private jad As Single
-    Private egir As Single
-    Private cmf As Single
-    Private tx As Single
-    Private ty As Single
-    Private tz As Single
-    Private px As Single
-    Private py As Single
 
     Private Sub btnCalc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnCalc.Click
         Dim siMol, tiMol, alMol, crMol, feiMol, feMol, mnMol, mgMol, caMol, naMol, kMol, factor As Single
