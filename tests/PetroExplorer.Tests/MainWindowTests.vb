@@ -4,19 +4,22 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub MainWindowStartsWithMenusStatusAndRecentFiles()
-        Dim recent As String = Path.Combine(Path.GetTempPath(), "recent.mdb")
-        SaveSetting(DbGuide.CatApps, "PetroExplorer", "1dbf", recent)
-        SaveSetting(DbGuide.CatApps, "PetroExplorer", "2dbf", "")
-        Dim frm As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
-        frm.Show()
-        Application.DoEvents()
-        Assert.Equal("Вход в программу выполнен", frm.tslblInfo.Text)
-        Assert.Same(frm.mnuMain, frm.Menu)
-        Assert.Equal("База", frm.MnuBaza.Text)
-        Assert.True(frm.mnuOldDb1.Visible)
-        Assert.Equal("&1 " & recent, frm.mnuOldDb1.Text)
-        Assert.False(frm.mnuOldDb2.Visible)
-        Assert.False(frm.mnuCalc.Visible)
-        frm.Close()
+        OnUi(Sub()
+                 Dim recent As String = Path.Combine(Path.GetTempPath(), "recent.mdb")
+                 ' The program keeps its settings under its own product name.
+                 SaveSetting(DbGuide.CatApps, "PetroExplorer", "1dbf", recent)
+                 SaveSetting(DbGuide.CatApps, "PetroExplorer", "2dbf", "")
+                 Dim frm As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
+                 frm.Show()
+                 Application.DoEvents()
+                 Assert.Equal("Вход в программу выполнен", frm.tslblInfo.Text)
+                 Assert.Same(frm.mnuMain, frm.Menu)
+                 Assert.Equal("База", frm.MnuBaza.Text)
+                 Assert.True(frm.mnuOldDb1.Visible)
+                 Assert.Equal("&1 " & recent, frm.mnuOldDb1.Text)
+                 Assert.False(frm.mnuOldDb2.Visible)
+                 Assert.False(frm.mnuCalc.Visible)
+                 frm.Close()
+             End Sub)
     End Sub
 End Class
