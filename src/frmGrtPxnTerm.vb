@@ -117,10 +117,10 @@ Public Class frmGrtPxnTerm
       rsSampPyr.Close()
 
       txtAnlNoCpx.Text = rsPyr.Fields("AnlNo").Value
-      ' For Cpx, CValue6 is Fe3, CValue7 is Fe and CValue9 is Mg. CValue8 is not read.
-      txtFeiCpx.Text = rsPyr.Fields("CValue6").Value
-      txtFeCpx.Text = rsPyr.Fields("CValue7").Value
-      txtMgCpx.Text = rsPyr.Fields("CValue9").Value
+      ' For Cpx (as frmPyr stores it), CValue5 is Fe3, CValue6 is Fe and CValue8 is Mg.
+      txtFeiCpx.Text = rsPyr.Fields("CValue5").Value
+      txtFeCpx.Text = rsPyr.Fields("CValue6").Value
+      txtMgCpx.Text = rsPyr.Fields("CValue8").Value
 
    End Sub
 

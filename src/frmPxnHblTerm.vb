@@ -49,9 +49,9 @@ Public Class frmPxnHblTerm
         txtSampNoCpx.Text = (rsS.Fields("SampNo").Value)
         rsS.Close()
         txtAnlNoCpx.Text = rsPyr.Fields("AnlNo").Value
-        txtFeiCpx.Text = rsPyr.Fields("CValue6").Value
-        txtFeCpx.Text = rsPyr.Fields("CValue7").Value
-        txtMgCpx.Text = rsPyr.Fields("CValue9").Value
+        txtFeiCpx.Text = rsPyr.Fields("CValue5").Value
+        txtFeCpx.Text = rsPyr.Fields("CValue6").Value
+        txtMgCpx.Text = rsPyr.Fields("CValue8").Value
     End Sub
 
     Private Sub CurrentRecordHbl()
