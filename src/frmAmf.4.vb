@@ -878,7 +878,7 @@ Partial Public Class frmAmf
         PrintCard = New PrintDocument
         ' Page settings come from the last use of the page-setup button, and they decide the
         ' orientation and MarginBounds the layout below is built from.
-        PrintCard.DefaultPageSettings = PrintSetup
+        If PrintSetup IsNot Nothing Then PrintCard.DefaultPageSettings = PrintSetup
 
         Dim pvw As New System.Windows.Forms.PrintPreviewDialog
         AddHandler Me.PrintCard.PrintPage, AddressOf Me.PrintCardPage

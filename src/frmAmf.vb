@@ -67,8 +67,8 @@ Partial Public Class frmAmf
     Private loc As String
 
     ''' <summary>
-    ''' PrintCard and PrintSetup are Nothing until code creates them. Printing, previewing or page
-    ''' setup before that point fails on a null reference.
+    ''' PrintCard and PrintSetup are Nothing until code creates them. Until Settings has made
+    ''' PrintSetup, the preview keeps the document's default page settings.
     ''' </summary>
     Private PrintCard As PrintDocument
     Private PrintSetup As PageSettings

@@ -909,7 +909,7 @@ Public Class frmFs
     Private Sub btnPrevPrint_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevPrint.Click
         PrintCard = New PrintDocument()
         ' PrintSetup stays Nothing until Settings has been pressed at least once.
-        PrintCard.DefaultPageSettings = PrintSetup
+        If PrintSetup IsNot Nothing Then PrintCard.DefaultPageSettings = PrintSetup
         Dim PPrtDlg As New PrintPreviewDialog()
         AddHandler PrintCard.PrintPage, AddressOf PrintCardPage
         PPrtDlg.Document = PrintCard

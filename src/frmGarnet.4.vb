@@ -854,7 +854,7 @@ End Sub
 
         'устанавливаем PageSettings объекта PrintDocument
         'для которого печать 
-        PrintCard.DefaultPageSettings = PrintSetup
+        If PrintSetup IsNot Nothing Then PrintCard.DefaultPageSettings = PrintSetup
 
         'объявляем объект PrintPreviewDialog 
 

@@ -778,7 +778,7 @@ Partial Public Class frmMic
 
         ' The preview uses whatever PrintSetup holds, so it can differ from a direct print in
         ' orientation and margins.
-        PrintCard.DefaultPageSettings = PrintSetup
+        If PrintSetup IsNot Nothing Then PrintCard.DefaultPageSettings = PrintSetup
 
         AddHandler PrintCard.PrintPage, AddressOf PrintCardPage
 

@@ -416,7 +416,7 @@ Partial Public Class frmNoname
         PrintCard = New Drawing.Printing.PrintDocument
         ' Preview uses whatever PrintSetup holds at this moment. Settings made in
         ' btnSetPrint_Click are only seen by documents created after that.
-        PrintCard.DefaultPageSettings = PrintSetup  'используются настройки печати
+        If PrintSetup IsNot Nothing Then PrintCard.DefaultPageSettings = PrintSetup  'используются настройки печати
 
         Dim PrintPreviewDialog1 As New PrintPreviewDialog
         AddHandler PrintCard.PrintPage, AddressOf PrintCardPage

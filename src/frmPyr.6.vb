@@ -604,7 +604,7 @@ Partial Public Class frmPyr
         PrintCard = New Printing.PrintDocument
         ' The page settings from btnSetPrint (landscape, margins) decide MarginBounds, and every
         ' position on the card is derived from MarginBounds.
-        PrintCard.DefaultPageSettings = PrintSetup
+        If PrintSetup IsNot Nothing Then PrintCard.DefaultPageSettings = PrintSetup
         Dim preView As New PrintPreviewDialog
 
         AddHandler PrintCard.PrintPage, AddressOf Me.PrintCardPage

@@ -12,7 +12,7 @@ Partial Public Class frmRock
         ' A new document is made for each preview, so PrintCardPage is attached only once to each
         ' document.
         PrintCard = New PrintDocument()
-        PrintCard.DefaultPageSettings = PrintSetup
+        If PrintSetup IsNot Nothing Then PrintCard.DefaultPageSettings = PrintSetup
         Dim PrintPreview As PrintPreviewDialog = New PrintPreviewDialog()
         AddHandler PrintCard.PrintPage, AddressOf PrintCardPage
         PrintPreview.Document = PrintCard
