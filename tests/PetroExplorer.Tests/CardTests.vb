@@ -21,7 +21,7 @@ Public Class CardTests
                 cmd.ExecuteNonQuery()
             End Using
         End Using
-        Dim pdfDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim pdfDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim before As String() = PdfFiles(pdfDir)
 
         OnUi(Sub()
@@ -41,16 +41,18 @@ Public Class CardTests
                      frm.btnPrint.PerformClick()
                  Finally
                      main.mnuClose.PerformClick()
+                     main.Close()
                  End Try
              End Sub)
 
-        ' The queue works on its own: wait for the new PDF and read its page.
+        ' The queue works on its own: wait for the new PDF of this card (others may print meanwhile).
         Dim text As String = ""
         For i As Integer = 1 To 120
             For Each pdf As String In PdfFiles(pdfDir).Except(before)
-                text = PdfText(pdf)
+                Dim page As String = PdfText(pdf)
+                If page.Contains("Анализы полевых шпатов") Then text = page
             Next
-            If text.Contains("55,5") Then Exit For
+            If text <> "" Then Exit For
             Threading.Thread.Sleep(500)
         Next
         Assert.Contains("Анализы полевых шпатов", text)
