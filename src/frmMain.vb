@@ -207,6 +207,7 @@ Public Class frmMain
             DbOld1 = vbNullString
             SaveINISettings()
         Else
+            DbName = DbPath
             OpenDb()
         End If
     End Sub
@@ -229,6 +230,7 @@ Public Class frmMain
             DbOld2 = vbNullString
             SaveINISettings()
         Else
+            DbName = DbPath
             OpenDb()
         End If
     End Sub
@@ -251,6 +253,7 @@ Public Class frmMain
             DbOld3 = vbNullString
             SaveINISettings()
         Else
+            DbName = DbPath
             OpenDb()
         End If
     End Sub
@@ -273,6 +276,7 @@ Public Class frmMain
             DbOld4 = vbNullString
             SaveINISettings()
         Else
+            DbName = DbPath
             OpenDb()
         End If
     End Sub

@@ -166,15 +166,16 @@ Namespace ADODB
             editRow = Nothing
         End Sub
 
+        ' As in ADO, a deleted row stays current (neither BOF nor EOF) until the next move.
         Public ReadOnly Property BOF() As Boolean
             Get
-                Return rows.Count = 0 OrElse pos < 0
+                Return Not deletedCurrent AndAlso (rows.Count = 0 OrElse pos < 0)
             End Get
         End Property
 
         Public ReadOnly Property EOF() As Boolean
             Get
-                Return rows.Count = 0 OrElse pos >= rows.Count
+                Return Not deletedCurrent AndAlso (rows.Count = 0 OrElse pos >= rows.Count)
             End Get
         End Property
 
