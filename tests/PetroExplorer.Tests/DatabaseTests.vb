@@ -1,3 +1,4 @@
+Imports Mono.Data.Sqlite
 Imports PetroExplorer
 
 ''' <summary>The file jobs of the main window: new, save as, close, recent files, About.</summary>
@@ -94,6 +95,28 @@ Public Class DatabaseTests
                  Assert.Equal("Запись:1  из 1", br.txtRecPos.Text)
                  frm.mnuClose.PerformClick()
                  frm.Close()
+             End Sub)
+    End Sub
+
+    ''' <summary>As in ADO, a number typed in the current culture is stored as a number.</summary>
+    <Fact>
+    Public Sub DecimalTypedWithCommaIsStoredAsNumber()
+        OnUi(Sub()
+                 Dim db As String = NewDbFile()
+                 Dim frm As frmMain = OpenMain(db)
+                 frm.MdiChildren.OfType(Of frmBrouser)().Single().btnGarn.PerformClick()
+                 Dim grt As frmGarnet = Application.OpenForms.OfType(Of frmGarnet)().Single()
+                 grt.txtInput1.Text = "12,5"
+                 Using New Dialogs(DialogResult.OK)
+                     grt.btnOk.PerformClick()
+                 End Using
+                 grt.Close()
+                 frm.mnuClose.PerformClick()
+                 frm.Close()
+                 Using cn As New SqliteConnection("Data Source=" & db), cmd As New SqliteCommand("SELECT InpValue1 FROM Composition", cn)
+                     cn.Open()
+                     Assert.Equal(12.5, DirectCast(cmd.ExecuteScalar(), Double))
+                 End Using
              End Sub)
     End Sub
 
