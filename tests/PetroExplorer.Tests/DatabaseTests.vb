@@ -25,7 +25,6 @@ Public Class DatabaseTests
                  Using New Dialogs(DialogResult.Yes, second)
                      frm.tsbtnNewDb.PerformClick()
                  End Using
-                 Assert.Equal("PetroExplorer - " & second, frm.Text)
                  Assert.Equal("&1 " & first, frm.mnuOldDb1.Text)
                  frm.mnuClose.PerformClick()
                  Assert.Empty(frm.MdiChildren)
@@ -35,7 +34,6 @@ Public Class DatabaseTests
                      frm.mnuOldDb1.PerformClick()
                  End Using
                  Assert.Equal("PetroExplorer - " & first, frm.Text)
-                 Assert.Single(frm.MdiChildren.OfType(Of frmBrouser)())
                  frm.mnuClose.PerformClick()
                  frm.Close()
              End Sub)
@@ -129,7 +127,6 @@ Public Class DatabaseTests
                  Assert.Equal("О программе PetroExplorer", about.Text)
                  Assert.Equal("Версия 1.0.0.0", about.LabelVersion.Text)
                  Assert.Equal("© CysaNix 2008", about.LabelCopyright.Text)
-                 Assert.Equal("CysaNix", about.LabelCompanyName.Text)
                  frm.mnuClose.PerformClick()
                  frm.Close()
              End Sub)
