@@ -346,11 +346,13 @@ Public Class frmBrouser
 
 #Region "Выборка анализов"
     Private Sub btnGarn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGarn.Click
-        ' The current sample's garnet query is put in sqlGarn before the form is created.
+        ' The current sample's garnet query is put in sqlGarn before the form is created. The form
+        ' opens in the browser's own MDI parent: ActiveForm is Nothing under X without a window
+        ' manager.
         sqlGarn = curGarn
         basOper = True
         Dim frm As New frmGarnet
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Выборка анализов гранатов из текущего образца"
         frm.Show()
     End Sub
@@ -359,7 +361,7 @@ Public Class frmBrouser
         sqlAmf = curAmf
         basOper = True
         Dim frm As New frmAmf
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Выборка анализов амфиболов из текущего образца"
         frm.Show()
     End Sub
@@ -368,7 +370,7 @@ Public Class frmBrouser
         sqlPyr = curPyr
         basOper = True
         Dim frm As New frmPyr
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Выборка анализов пироксенов из текущего образца"
         frm.Show()
     End Sub
@@ -377,7 +379,7 @@ Public Class frmBrouser
         sqlFs = curFs
         basOper = True
         Dim frm As New frmFs
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Выборка анализов полевых шпатов из текущего образца"
         frm.Show()
     End Sub
@@ -386,7 +388,7 @@ Public Class frmBrouser
         sqlMic = curMic
         basOper = True
         Dim frm As New frmMic
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Выборка анализов слюд из текущего образца"
         frm.Show()
     End Sub
@@ -395,7 +397,7 @@ Public Class frmBrouser
         sqlNoname = curNoname
         basOper = True
         Dim frm As New frmNoname
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Выборка анализов других минералов из текущего образца"
         frm.Show()
     End Sub
@@ -404,7 +406,7 @@ Public Class frmBrouser
         sqlRock = curRock
         basOper = True
         Dim frm As New frmRock
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Выборка анализов пород из текущего образца"
         frm.Show()
     End Sub
@@ -419,7 +421,7 @@ Public Class frmBrouser
             sqlGarn = curGarn
             sqlPyr = curPyr
             Dim frm As New frmGrtPxnTerm
-            frm.MdiParent = ActiveForm
+            frm.MdiParent = MdiParent
             frmMain.tslblInfo.Text = "Grt-Pxn геотермометр загружен"
             frm.Show()
         End If
@@ -427,7 +429,7 @@ Public Class frmBrouser
             sqlGarn = curGarn
             sqlAmf = curAmf
             Dim frm As New frmGrtHblTerm
-            frm.MdiParent = ActiveForm
+            frm.MdiParent = MdiParent
             frmMain.tslblInfo.Text = "Grt-Hbl геотермометр загружен"
             frm.Show()
         End If
@@ -435,7 +437,7 @@ Public Class frmBrouser
             sqlGarn = curGarn
             sqlMic = curMic
             Dim frm As New frmGntBiTerm
-            frm.MdiParent = ActiveForm
+            frm.MdiParent = MdiParent
             frmMain.tslblInfo.Text = "Grt-Bi геотермометр загружен"
             frm.Show()
         End If
@@ -443,7 +445,7 @@ Public Class frmBrouser
             sqlAmf = curAmf
             sqlFs = curFs
             Dim frm As New frmHblPlTerm
-            frm.MdiParent = ActiveForm
+            frm.MdiParent = MdiParent
             frmMain.tslblInfo.Text = "Hbl-Pl геотермометр загружен"
             frm.Show()
         End If
@@ -451,14 +453,14 @@ Public Class frmBrouser
             sqlAmf = curAmf
             sqlPyr = curPyr
             Dim frm As New frmPxnHblTerm
-            frm.MdiParent = ActiveForm
+            frm.MdiParent = MdiParent
             frmMain.tslblInfo.Text = "Pxn-Hbl геотермометр загружен"
             frm.Show()
         End If
         If cmbTerm.SelectedItem = "Hbl геобарометр" Then
             sqlAmf = curAmf
             Dim frm As New frmHblBar
-            frm.MdiParent = ActiveForm
+            frm.MdiParent = MdiParent
             frmMain.tslblInfo.Text = "Hbl геобарометр загружены"
             frm.Show()
         End If
@@ -468,7 +470,7 @@ Public Class frmBrouser
 #Region "Импорт"
     Private Sub btnImp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImp.Click
         Dim frm As New frmImp
-        frm.MdiParent = ActiveForm
+        frm.MdiParent = MdiParent
         frmMain.tslblInfo.Text = "Импорт внешних данных"
         frm.Show()
     End Sub
