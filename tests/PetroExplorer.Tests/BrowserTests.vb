@@ -182,7 +182,6 @@ Public Class BrowserTests
                  Assert.Equal({"Доступные сенсоры", "Grt-Pxn геотермометр"}, b.cmbTerm.Items.Cast(Of String)())
                  b.cmbTerm.SelectedIndex = 1
                  b.btnSens.PerformClick()
-                 Application.DoEvents()
                  Dim t As frmGrtPxnTerm = main.MdiChildren.OfType(Of frmGrtPxnTerm)().Single()
                  Assert.Equal("Запись:1  из 2", t.txtRecPosGrt.Text)
                  main.mnuClose.PerformClick()

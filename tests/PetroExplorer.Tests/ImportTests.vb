@@ -63,7 +63,7 @@ Public Class ImportTests
     End Sub
 
     <Fact>
-    Public Sub NoFileChosenAndAnUnreadableFileStoreNothing()
+    Public Sub NoFileChosenAndAnUnreadableFileAreRefused()
         OnUi(Sub()
                  Dim db As String = NewDbFile()
                  Dim main As frmMain = OpenMain(db)
