@@ -208,7 +208,7 @@ Namespace ADODB
         End Sub
 
         Public Sub MoveNext()
-            If EOF AndAlso Not deletedCurrent Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
+            If EOF Then Throw New InvalidOperationException("Either BOF or EOF is True, or the current record has been deleted.")
             ' After Delete the next row has already moved into the deleted row's place.
             MoveTo(If(deletedCurrent, pos, pos + 1))
         End Sub
