@@ -153,10 +153,9 @@ Module DgrmEdit
         Dim i, j, curNum As Integer
         Dim nextChar, nameAxe As String
 
-        ' An empty formula only clears arInp2(0), so arInp2 must already have at least one
-        ' element. Any later entries from an earlier call are kept.
+        ' An empty formula leaves arInp2 as a single empty entry, so it evaluates to 0.
         If sIn = "" Then
-            arInp2(0) = ""
+            ReDim arInp2(0)
             Exit Sub
         End If
 
@@ -277,11 +276,11 @@ Module DgrmEdit
             ElseIf nameAxe = "XFe" Then
                 bdCol = CSng(rsGrafData.Fields("ModValue1").Value)
             ElseIf nameAxe = "XMn" Then
-                bdCol = CSng(rsGrafData.Fields("ModValue2").Value)
-            ElseIf nameAxe = "XMg" Then
-                ' In this group XMg reads ModValue4 and ModMg reads ModValue3, so the ModValue
-                ' order differs from groups 2 and 5.
                 bdCol = CSng(rsGrafData.Fields("ModValue4").Value)
+            ElseIf nameAxe = "XMg" Then
+                ' In this group XMg reads ModValue2, ModMg ModValue3 and XMn ModValue4, as frmGarnet
+                ' stores them, so the ModValue order differs from groups 2 and 5.
+                bdCol = CSng(rsGrafData.Fields("ModValue2").Value)
             ElseIf nameAxe = "XCa" Then
                 bdCol = CSng(rsGrafData.Fields("ModValue5").Value)
             ElseIf nameAxe = "ModMg" Then

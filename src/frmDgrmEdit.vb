@@ -164,7 +164,7 @@ Public Class frmDgrmEdit
                                                 "FeO", "MnO", "MgO", "CaO", "BaO", _
                                                 "SrO", "Na2O", "K2O", _
                                                 "Si", "Ti", "Al", "Cr", "Fe3", "Fe", _
-                                                "Mn", "Mg", "Ca", "Ba", "SrO", "Na", _
+                                                "Mn", "Mg", "Ca", "Ba", "Sr", "Na", _
                                                 "K", "Alb", "Anort", "Kfs", "XCa", _
                                                 "XNa", "XK"}
         lstMin.Items.AddRange(paramFs)
