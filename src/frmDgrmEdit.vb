@@ -378,11 +378,9 @@ Public Class frmDgrmEdit
         For i = 1 To 9
             Dim lmk As Single = xL + (cdel / 2) * i
             Dim hmk As Single = yL - i * (cdel / 2) * Math.Sqrt(3)
-            Dim hl As Single = yL - (cdel / 2) * i
+            Dim hl As Single = xR - (cdel / 2) * i
             Dim hr As Single = hmk
-            ' The far end of each horizontal line uses yL as an x coordinate. yL - i*cdel/2 equals
-            ' the right-side point xR - i*cdel/2 only because xR and yL are both 270 in the 315 by
-            ' 315 box. A picture box that is not square would move these ends off the right side.
+            ' The far end of each horizontal line is the right-side point xR - i*cdel/2.
             g.DrawLine(penGray, lmk, hmk, hl, hr)
         Next i
 

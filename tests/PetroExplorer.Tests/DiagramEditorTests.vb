@@ -95,6 +95,9 @@ Public Class DiagramEditorTests
                  Dim p2 As Point = TrianglePoint(f, 47.061 + 1.288, 14.561, 36.995)
                  Assert.Equal(Red, PixelAt(f.pbDgrm.Image, p1))
                  Assert.Equal(Red, PixelAt(f.pbDgrm.Image, p2))
+                 ' The 10 % grid line reaches the right side: a grid pixel 5 px left of its end.
+                 Dim endOf10 As Point = TrianglePoint(f, 0, 90, 10)
+                 Assert.NotEqual(Color.FromArgb(255, 255, 255), PixelAt(f.pbDgrm.Image, New Point(endOf10.X - 5, endOf10.Y)))
 
                  Dim jpg As String = Path.Combine(Path.GetTempPath(), "petro-tests", Guid.NewGuid().ToString("N") & ".jpg")
                  Using New Dialogs(DialogResult.OK, jpg)
