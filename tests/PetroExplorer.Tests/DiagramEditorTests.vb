@@ -53,8 +53,11 @@ Public Class DiagramEditorTests
         Return main.MdiChildren.OfType(Of frmDgrmEdit)().Single()
     End Function
 
+    ''' <summary>Closes the database and the main window, so the next test starts a new one.</summary>
     Private Shared Sub CloseDb()
-        Global.PetroExplorer.My.MyProject.Forms.frmMain.mnuClose.PerformClick()
+        Dim main As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
+        main.mnuClose.PerformClick()
+        main.Close()
     End Sub
 
     ''' <summary>Presses a button and answers any message it shows; returns what was shown.</summary>
