@@ -398,7 +398,7 @@ Public Class frmFs
         molSi = sic / 60.06
         molTi = tic / 79.9
         molAl = alc / 50.97
-        molFei = feic / 159.7
+        molFei = feic / 79.85
         molFe = fec / 71.94
         molMn = mnc / 70.93
         molMg = mgc / 40.32
