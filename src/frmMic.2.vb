@@ -262,9 +262,9 @@ Partial Public Class frmMic
         rsMic.Fields("CValue16").Value = txtOH.Text
         rsMic.Fields("CValue17").Value = txtAliv.Text
         rsMic.Fields("CValue18").Value = txtAlvi.Text
-        rsMic.Fields("ModValue1").Value = txtXfe.Text
-        rsMic.Fields("ModValue2").Value = txtXmn.Text
-        rsMic.Fields("ModValue3").Value = txtXmg.Text
+        rsMic.Fields("ModValue1").Value = txtXmg.Text
+        rsMic.Fields("ModValue2").Value = txtXfe.Text
+        rsMic.Fields("ModValue3").Value = txtXmn.Text
         rsMic.Fields("ModValue4").Value = txtXca.Text
         rsMic.Fields("Minal1").Value = txtFlog.Text
         rsMic.Fields("Minal2").Value = txtAnn.Text

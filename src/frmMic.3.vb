@@ -28,7 +28,7 @@ Partial Public Class frmMic
         nac_n = nac / 30.98945
         kc_n = kc / 47.098
         fc_n = fc / 18.9984
-        clc_n = clc / 70.906
+        clc_n = clc / 35.453
         ' ohc_n is scaled by f1 like the others but is not part of the cation sum.
         ohc_n = ohc / 18.016 * 2 'умножаем для на количество атомов воды (для этих трех минералов оно равно 2)
 
