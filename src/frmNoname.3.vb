@@ -68,6 +68,8 @@ Partial Public Class frmNoname
         frmMain.tslblInfo.Text = "Анализ переопределен как анализ граната"
         rsNon.Close()
         Me.Close()
+        sqlGarn = fltGarn
+        ShowAs(New frmGarnet)
     End Sub
 
     Private Sub btnAmf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmf.Click
@@ -143,6 +145,8 @@ Partial Public Class frmNoname
         frmMain.tslblInfo.Text = "Анализ переопределен как анализ амфибола"
         rsNon.Close()
         Me.Close()
+        sqlAmf = fltAmf
+        ShowAs(New frmAmf)
     End Sub
 
     Private Sub btnPyr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPyr.Click
@@ -208,6 +212,8 @@ Partial Public Class frmNoname
         frmMain.tslblInfo.Text = "Анализ переопределен как анализ пироксена"
         rsNon.Close()
         Me.Close()
+        sqlPyr = fltPyr
+        ShowAs(New frmPyr)
     End Sub
 
     Private Sub btnFs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFs.Click
@@ -254,6 +260,8 @@ Partial Public Class frmNoname
         frmMain.tslblInfo.Text = "Анализ переопределен как анализ полевого шпата"
         rsNon.Close()
         Me.Close()
+        sqlFs = fltFs
+        ShowAs(New frmFs)
     End Sub
 
     Private Sub btnMic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMic.Click
@@ -310,6 +318,16 @@ Partial Public Class frmNoname
         frmMain.tslblInfo.Text = "Анализ переопределен как анализ слюды"
         rsNon.Close()
         Me.Close()
+        sqlMic = fltMic
+        ShowAs(New frmMic)
+    End Sub
+
+    ''' <summary>
+    ''' The recalculated row opens in its new type's form, which shows all analyses of that type.
+    ''' </summary>
+    Private Sub ShowAs(ByVal frm As Form)
+        frm.MdiParent = frmMain
+        frm.Show()
     End Sub
 
     Public Sub PrintingCard()
