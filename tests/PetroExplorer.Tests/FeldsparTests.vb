@@ -28,6 +28,7 @@ Public Class FeldsparTests
                                frm.txtAb.Text, frm.txtAn.Text, frm.txtKfs.Text, frm.txtXca.Text, frm.txtXna.Text, frm.txtXk.Text})
                  Assert.Equal("Запись:1  из 1", frm.txtRecPos.Text)
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 
@@ -47,6 +48,7 @@ Public Class FeldsparTests
                  Assert.False(frm.btnCalc.Enabled)
                  frm.btnClose.PerformClick()
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 End Class

@@ -29,6 +29,7 @@ Public Class MicaTests
                                frm.txtF.Text, frm.txtCl.Text, frm.txtOH.Text, frm.txtAliv.Text, frm.txtAlvi.Text,
                                frm.txtXmg.Text, frm.txtXfe.Text, frm.txtXmn.Text, frm.txtXca.Text, frm.txtFlog.Text, frm.txtAnn.Text})
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 
@@ -47,6 +48,7 @@ Public Class MicaTests
                  Assert.False(frm.btnCalc.Enabled)
                  frm.btnClose.PerformClick()
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 End Class

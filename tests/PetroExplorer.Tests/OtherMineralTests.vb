@@ -32,6 +32,7 @@ Public Class OtherMineralTests
                                frm.txtMn.Text, frm.txtMg.Text, frm.txtCa.Text, frm.txtNa.Text, frm.txtK.Text, frm.txtOH.Text,
                                frm.txtXfe.Text, frm.txtXmg.Text, frm.txtXmn.Text, frm.txtXca.Text})
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 
@@ -55,6 +56,7 @@ Public Class OtherMineralTests
                      Assert.Equal({"PetroExplorer: Анализы отсутствуют!"}, d.Seen)
                  End Using
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 
@@ -69,6 +71,7 @@ Public Class OtherMineralTests
                  Assert.False(frm.btnCalc.Enabled)
                  frm.btnClose.PerformClick()
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 End Class

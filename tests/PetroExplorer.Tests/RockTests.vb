@@ -43,6 +43,7 @@ Public Class RockTests
                  Assert.Equal(shown.Select(Function(t) CDbl(t)), names.Select(Function(n) CDbl(Box(frm, n).Text)))
                  Assert.Equal("Гипергидролизат", frm.txtLitotype.Text)
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 
@@ -61,6 +62,7 @@ Public Class RockTests
                  Assert.False(frm.btnCalc.Enabled)
                  frm.btnClose.PerformClick()
                  main.mnuClose.PerformClick()
+                 main.Close()
              End Sub)
     End Sub
 End Class
