@@ -265,7 +265,7 @@ Partial Public Class frmAmf
         ' SampNo holds the integer Cod of the Samples row and is appended unquoted. A Samples row
         ' with that Cod must exist, because reading a field from an empty result fails.
         sqlSamp = "Select * from Samples where Cod="
-        sqlSamp += sNo
+        sqlSamp &= sNo
         rsTemp.Open(sqlSamp, strConnect, -1, -1)
         txtSampNo.Text = rsTemp("SampNo").Value
         txtDescr1.Text = rsTemp("Descr1").Value

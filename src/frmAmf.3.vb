@@ -74,7 +74,7 @@ Partial Public Class frmAmf
         molK = kc / 47.1
         molBa = bac / 153.36
         molF = fc / 19
-        molCl = clc / 74.95
+        molCl = clc / 35.45
         ' One H2O gives two OH, hence the factor 2; oxOH below counts the single oxygen per H2O.
         molOH = ohc / 18.016 * 2
         'шаг №2
