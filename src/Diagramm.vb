@@ -94,7 +94,7 @@ Module Diagramm
         End If
     End Sub
     ''' <summary>
-    ''' This only stores the point and raises SetMark; nothing is drawn here.
+    ''' Stores the point, raises SetMark and repaints the diagram, whose Paint handler draws the marker.
     ''' </summary>
     Public Sub Drw(ByVal trx As Single, ByVal tryg As Single, ByVal trz As Single, ByVal planx As Single, ByVal plany As Single)
         dtx = trx
@@ -103,6 +103,7 @@ Module Diagramm
         dpx = planx
         dpy = plany
         SetMark = True
+        frmKlassDgrm.pictDgrm.Invalidate()
     End Sub
     Public Sub InitDgrm1()
         sMarg = 45

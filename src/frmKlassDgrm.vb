@@ -92,7 +92,7 @@ Public Class frmKlassDgrm
 
         Dim font1 As Font = New Font("Arial", 8, FontStyle.Regular)
 
-        pictDgrm.Image = bmap
+        If pictDgrm.Image IsNot bmap Then pictDgrm.Image = bmap
         g = Graphics.FromImage(bmap)
 
         g.DrawLine(penChert, xL, yL, xT, yT)
@@ -139,7 +139,7 @@ Public Class frmKlassDgrm
 
         Dim font1 As Font = New Font("Arial", 8, FontStyle.Regular)
 
-        pictDgrm.Image = bmap
+        If pictDgrm.Image IsNot bmap Then pictDgrm.Image = bmap
         g = Graphics.FromImage(bmap)
         g.DrawLine(penChert, xL, yL, xUp, yUp)
         g.DrawLine(penChert, xL, yL, xR, yR)
@@ -340,6 +340,8 @@ Public Class frmKlassDgrm
                 Dim newYb As Single = h
                 ' Single coordinates are rounded to Integer by the Point conversion.
                 g.DrawImage(imlMark.Images(currentMark), New Point(newXb, newYb))
+                ' The picture box shows the bitmap before this handler draws on it: paint once more.
+                pictDgrm.Invalidate()
 
             End If
 
