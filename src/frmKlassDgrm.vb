@@ -113,7 +113,7 @@ Public Class frmKlassDgrm
         Next
         'Деления нижних сторон
         For i = 1 To 9
-            g.DrawLine(pendel, xL + delta / 2 * i, CSng(yL - i * (delta / 2) * Math.Sqrt(3)), yL - delta / 2 * i, CSng(yL - i * (delta / 2) * Math.Sqrt(3)))
+            g.DrawLine(pendel, xL + delta / 2 * i, CSng(yL - i * (delta / 2) * Math.Sqrt(3)), xR - delta / 2 * i, CSng(yL - i * (delta / 2) * Math.Sqrt(3)))
         Next
 
         Dim strlR, strlL, strlT As String 'Строки для подписей углов треугольника

@@ -79,6 +79,9 @@ Public Class GarnetTests
                  Dim d As frmKlassDgrm = Global.PetroExplorer.My.MyProject.Forms.frmKlassDgrm
                  Application.DoEvents()
                  Assert.Equal("Диаграмма 4. Диаграмма состава гранатов 1", d.lblNdiag.Text)
+                 ' The lowest grid line parallel to the base reaches the right side.
+                 Dim w As Integer = d.pictDgrm.Width, y As Integer = d.pictDgrm.Height - 45 - CInt((w - 90) / 20 * Math.Sqrt(3))
+                 Assert.Contains(Enumerable.Range(y - 1, 3), Function(py) CType(d.pictDgrm.Image, Bitmap).GetPixel(w - 45 - (w - 90) \ 20 - 3, py).R < 250)
                  ' Before Calc every share is 0: nothing to plot.
                  Using dlg As New Dialogs(DialogResult.OK)
                      f.btnDraw.PerformClick()
