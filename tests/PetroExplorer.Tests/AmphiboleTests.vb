@@ -29,7 +29,7 @@ Public Class AmphiboleTests
                  Dim g As frmAmf = Application.OpenForms.OfType(Of frmAmf)().Single()
                  Assert.Equal("0,076", g.txtCl.Text)
                  Assert.Equal("Паргасит", g.txtSort.Text)
-                 CalcForms.CloseAll()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -73,8 +73,7 @@ Public Class BrowserTests
                  b.btnFirst.PerformClick()
                  b.btnLast.PerformClick()
                  Assert.Equal("Запись:2  из 2", b.txtRecPos.Text)
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -110,8 +109,7 @@ Public Class BrowserTests
                  Assert.Equal(1L, Scalar(file, "SELECT count(*) FROM Samples"))
                  Assert.Equal(0L, Scalar(file, "SELECT count(*) FROM Composition"))
                  Assert.False(b.btnDel.Enabled)
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -139,8 +137,7 @@ Public Class BrowserTests
                  End Using
                  Assert.Equal("Запись:1  из 3", b.txtRecPos.Text)
                  Assert.Equal("", b.txtSearch.Text)
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -154,9 +151,8 @@ Public Class BrowserTests
                  AddAnalyses(file, 1, {1, 1, 1, 1, 1, 1, 1})
                  AddAnalyses(file, 2, {2, 3, 4, 5, 6, 7, 8})
                  b.btnLast.PerformClick()
-                 ' frmAmf is left out: its own CurrentRecord fails on load (issue 5's form).
-                 Dim buttons As Button() = {b.btnGarn, Nothing, b.btnPyr, b.btnFs, b.btnMic, b.btnRocks, b.btnNoname}
-                 For Each t As Integer In {1, 3, 4, 5, 6, 7}
+                 Dim buttons As Button() = {b.btnGarn, b.btnAmf, b.btnPyr, b.btnFs, b.btnMic, b.btnRocks, b.btnNoname}
+                 For t As Integer = 1 To 7
                      buttons(t - 1).PerformClick()
                      Dim frm As Form = main.MdiChildren.Single(Function(f) f IsNot b)
                      ' The current sample has t + 1 analyses of the type, the other sample one.
@@ -164,8 +160,7 @@ Public Class BrowserTests
                      Assert.True(Ctl(frm, "btnAdNew").Visible And Ctl(frm, "btnDel").Visible, frm.Name)
                      frm.Close()
                  Next
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -184,8 +179,7 @@ Public Class BrowserTests
                  b.btnSens.PerformClick()
                  Dim t As frmGrtPxnTerm = main.MdiChildren.OfType(Of frmGrtPxnTerm)().Single()
                  Assert.Equal("Запись:1  из 2", t.txtRecPosGrt.Text)
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -40,8 +40,7 @@ Public Class CardTests
                      Assert.Equal(1, preview.GetPreviewPageInfo().Length)
                      frm.btnPrint.PerformClick()
                  Finally
-                     main.mnuClose.PerformClick()
-                     main.Close()
+                     CloseAll()
                  End Try
              End Sub)
 

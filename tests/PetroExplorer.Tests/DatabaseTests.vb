@@ -34,8 +34,7 @@ Public Class DatabaseTests
                      frm.mnuOldDb1.PerformClick()
                  End Using
                  Assert.Equal("PetroExplorer - " & first, frm.Text)
-                 frm.mnuClose.PerformClick()
-                 frm.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -52,8 +51,7 @@ Public Class DatabaseTests
                  ' The copy holds the blank sample the browser stored in the original.
                  Assert.Equal(File.ReadAllBytes(db), File.ReadAllBytes(copy))
                  Assert.Equal("PetroExplorer - " & copy, frm.Text)
-                 frm.mnuClose.PerformClick()
-                 frm.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -91,8 +89,7 @@ Public Class DatabaseTests
                      br.btnDel.PerformClick()
                  End Using
                  Assert.Equal("Запись:1  из 1", br.txtRecPos.Text)
-                 frm.mnuClose.PerformClick()
-                 frm.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -109,8 +106,7 @@ Public Class DatabaseTests
                      grt.btnOk.PerformClick()
                  End Using
                  grt.Close()
-                 frm.mnuClose.PerformClick()
-                 frm.Close()
+                 CloseAll()
                  Using cn As New SqliteConnection("Data Source=" & db), cmd As New SqliteCommand("SELECT InpValue1 FROM Composition", cn)
                      cn.Open()
                      Assert.Equal(12.5, DirectCast(cmd.ExecuteScalar(), Double))
@@ -127,8 +123,7 @@ Public Class DatabaseTests
                  Assert.Equal("О программе PetroExplorer", about.Text)
                  Assert.Equal("Версия 1.0.0.0", about.LabelVersion.Text)
                  Assert.Equal("© CysaNix 2008", about.LabelCopyright.Text)
-                 frm.mnuClose.PerformClick()
-                 frm.Close()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

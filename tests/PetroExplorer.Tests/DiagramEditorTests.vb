@@ -56,8 +56,7 @@ Public Class DiagramEditorTests
     ''' <summary>Closes the database and the main window, so the next test starts a new one.</summary>
     Private Shared Sub CloseDb()
         Dim main As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
-        main.mnuClose.PerformClick()
-        main.Close()
+        CloseAll()
     End Sub
 
     ''' <summary>Presses a button and answers any message it shows; returns what was shown.</summary>

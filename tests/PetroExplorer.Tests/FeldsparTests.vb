@@ -27,28 +27,7 @@ Public Class FeldsparTests
                                frm.txtMg.Text, frm.txtCa.Text, frm.txtBa.Text, frm.txtSr.Text, frm.txtNa.Text, frm.txtK.Text,
                                frm.txtAb.Text, frm.txtAn.Text, frm.txtKfs.Text, frm.txtXca.Text, frm.txtXna.Text, frm.txtXk.Text})
                  Assert.Equal("Запись:1  из 1", frm.txtRecPos.Text)
-                 main.mnuClose.PerformClick()
-                 main.Close()
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub NoAnalysesOrZeroSumLeaveCalcShut()
-        OnUi(Sub()
-                 Dim main As frmMain = OpenMain(NewDbFile())
-                 Using d As New Dialogs()
-                     main.mnuFs.PerformClick()
-                     Assert.Equal({"PetroExplorer: Анализы отсутствуют!"}, d.Seen)
-                 End Using
-                 Assert.Empty(Application.OpenForms.OfType(Of frmFs)())
-                 main.MdiChildren.OfType(Of frmBrouser)().Single().btnFs.PerformClick()
-                 Dim frm As frmFs = Application.OpenForms.OfType(Of frmFs)().Single()
-                 frm.btnOk.PerformClick()
-                 Assert.Equal("0,00", frm.txtSum.Text)
-                 Assert.False(frm.btnCalc.Enabled)
-                 frm.btnClose.PerformClick()
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -24,10 +24,14 @@ Public Class GarnetTests
                      main.mnuGarnet.PerformClick()
                      main.mnuAmf.PerformClick()
                      main.mnuPyr.PerformClick()
-                     Assert.Equal(Enumerable.Repeat("PetroExplorer: Анализы отсутствуют!", 3), d.Seen)
+                     main.mnuFs.PerformClick()
+                     main.mnuMic.PerformClick()
+                     main.mnuRock.PerformClick()
+                     main.mnuNoname.PerformClick()
+                     Assert.Equal(Enumerable.Repeat("PetroExplorer: Анализы отсутствуют!", 7), d.Seen)
                  End Using
                  Assert.Empty(Application.OpenForms.OfType(Of frmGarnet)())
-                 CalcForms.CloseAll()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -52,7 +56,7 @@ Public Class GarnetTests
                  Assert.Equal("Запись:1  из 1", g.txtRecPos.Text)
                  Assert.Equal("0,233", g.txtFei.Text)
                  Assert.Equal("59,654", g.txtAlm.Text)
-                 CalcForms.CloseAll()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -66,7 +70,7 @@ Public Class GarnetTests
                      Assert.False(f.btnCalc.Enabled)
                      Assert.Contains("PetroExplorer: Недостаточно данных для расчета!", d.Seen)
                  End Using
-                 CalcForms.CloseAll()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -104,7 +108,7 @@ Public Class GarnetTests
                  Using img As Image = Image.FromFile(file)
                      Assert.Equal(Imaging.ImageFormat.Jpeg, img.RawFormat)
                  End Using
-                 CalcForms.CloseAll()
+                 CloseAll()
              End Sub)
     End Sub
 End Class
@@ -137,14 +141,6 @@ Friend Module CalcForms
             Return Global.PetroExplorer.My.MyProject.Forms.frmMain
         End Get
     End Property
-
-    ''' <summary>Closes the database, the forms that are not the main window's children and the main window.</summary>
-    Sub CloseAll()
-        Main.mnuClose.PerformClick()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
-    End Sub
 
     ''' <summary>
     ''' The diagram's picture holds marker mark centred where the triangle puts the point of the

@@ -57,8 +57,7 @@ Public Class ImportTests
                  b.btnGarn.PerformClick()
                  Dim g As frmGarnet = main.MdiChildren.OfType(Of frmGarnet)().Single()
                  Assert.Equal("Grt-1|38,5|0,1|21,6|28,4|4,3", g.txtAnlNo.Text & "|" & g.txtInput1.Text & "|" & g.txtInput2.Text & "|" & g.txtInput3.Text & "|" & g.txtInput6.Text & "|" & g.txtInput9.Text)
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -82,8 +81,7 @@ Public Class ImportTests
                  End Using
                  Dim imp As frmImp = main.MdiChildren.OfType(Of frmImp)().Single()
                  Assert.False(imp.btnGrt.Visible Or imp.btnPyr.Visible)
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -28,27 +28,7 @@ Public Class MicaTests
                                frm.txtFe.Text, frm.txtMn.Text, frm.txtMg.Text, frm.txtCa.Text, frm.txtBa.Text, frm.txtNa.Text, frm.txtK.Text,
                                frm.txtF.Text, frm.txtCl.Text, frm.txtOH.Text, frm.txtAliv.Text, frm.txtAlvi.Text,
                                frm.txtXmg.Text, frm.txtXfe.Text, frm.txtXmn.Text, frm.txtXca.Text, frm.txtFlog.Text, frm.txtAnn.Text})
-                 main.mnuClose.PerformClick()
-                 main.Close()
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub NoAnalysesOrZeroSumLeaveCalcShut()
-        OnUi(Sub()
-                 Dim main As frmMain = OpenMain(NewDbFile())
-                 Using d As New Dialogs()
-                     main.mnuMic.PerformClick()
-                     Assert.Equal({"PetroExplorer: Анализы отсутствуют!"}, d.Seen)
-                 End Using
-                 main.MdiChildren.OfType(Of frmBrouser)().Single().btnMic.PerformClick()
-                 Dim frm As frmMic = Application.OpenForms.OfType(Of frmMic)().Single()
-                 frm.btnOk.PerformClick()
-                 Assert.Equal("0,00", frm.txtSum.Text)
-                 Assert.False(frm.btnCalc.Enabled)
-                 frm.btnClose.PerformClick()
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

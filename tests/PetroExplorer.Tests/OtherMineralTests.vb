@@ -31,8 +31,7 @@ Public Class OtherMineralTests
                               {frm.txtSi.Text, frm.txtTi.Text, frm.txtAl.Text, frm.txtCr.Text, frm.txtFei.Text, frm.txtFe.Text,
                                frm.txtMn.Text, frm.txtMg.Text, frm.txtCa.Text, frm.txtNa.Text, frm.txtK.Text, frm.txtOH.Text,
                                frm.txtXfe.Text, frm.txtXmg.Text, frm.txtXmn.Text, frm.txtXca.Text})
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -42,7 +41,8 @@ Public Class OtherMineralTests
                  Dim main As frmMain = OpenMain(NewDbFile())
                  ' Button, its form, the box where that form shows MgO 46,5.
                  For Each c In {Tuple.Create("btnGart", GetType(frmGarnet), "txtInput8"), Tuple.Create("btnPyr", GetType(frmPyr), "txtInput8"),
-                                Tuple.Create("btnFs", GetType(frmFs), "txtInput7"), Tuple.Create("btnMic", GetType(frmMic), "txtInput9")}
+                                Tuple.Create("btnFs", GetType(frmFs), "txtInput7"), Tuple.Create("btnMic", GetType(frmMic), "txtInput9"),
+                                Tuple.Create("btnAmf", GetType(frmAmf), "txtInput9")}
                      Dim frm As frmNoname = Typed(main)
                      CType(frm.Controls.Find(c.Item1, True).Single(), Button).PerformClick()
                      Assert.True(frm.IsDisposed)
@@ -51,27 +51,23 @@ Public Class OtherMineralTests
                      Assert.Equal({"40", "46,5"}, {opened.Controls.Find("txtInput1", True).Single().Text, opened.Controls.Find(c.Item3, True).Single().Text})
                      opened.Close()
                  Next
-                 Using d As New Dialogs()
-                     main.mnuNoname.PerformClick()
-                     Assert.Equal({"PetroExplorer: Анализы отсутствуют!"}, d.Seen)
-                 End Using
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
     <Fact>
     Public Sub ZeroSumLeavesCalcShut()
         OnUi(Sub()
-                 Dim main As frmMain = OpenMain(NewDbFile())
-                 main.MdiChildren.OfType(Of frmBrouser)().Single().btnNoname.PerformClick()
-                 Dim frm As frmNoname = Application.OpenForms.OfType(Of frmNoname)().Single()
-                 frm.btnOk.PerformClick()
-                 Assert.Equal("0,00", frm.txtSum.Text)
-                 Assert.False(frm.btnCalc.Enabled)
-                 frm.btnClose.PerformClick()
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 Dim br As frmBrouser = OpenMain(NewDbFile()).MdiChildren.OfType(Of frmBrouser)().Single()
+                 For Each button As String In {"btnFs", "btnMic", "btnRocks", "btnNoname"}
+                     CType(br.Controls.Find(button, True).Single(), Button).PerformClick()
+                     Dim frm As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                     CType(frm.Controls.Find("btnOk", True).Single(), Button).PerformClick()
+                     Assert.Equal("0,00", frm.Controls.Find("txtSum", True).Single().Text)
+                     Assert.False(frm.Controls.Find("btnCalc", True).Single().Enabled)
+                     frm.Close()
+                 Next
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -37,7 +37,7 @@ Public Class PyroxeneTests
                  Dim g As frmPyr = Application.OpenForms.OfType(Of frmPyr)().Single()
                  Assert.Equal("Авгит", g.txtSort.Text)
                  Assert.Equal("0,023", g.txtFei.Text)
-                 CalcForms.CloseAll()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -54,7 +54,7 @@ Public Class PyroxeneTests
                  Application.DoEvents()
                  ' En 42,68 (left), Fs 14,36 (right), Wo 42,96 (top).
                  CalcForms.MarkerAt(d, 0, 42.68, 14.36, 42.96)
-                 CalcForms.CloseAll()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

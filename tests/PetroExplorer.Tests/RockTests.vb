@@ -42,27 +42,7 @@ Public Class RockTests
                  frm = Application.OpenForms.OfType(Of frmRock)().Single()
                  Assert.Equal(shown.Select(Function(t) CDbl(t)), names.Select(Function(n) CDbl(Box(frm, n).Text)))
                  Assert.Equal("Гипергидролизат", frm.txtLitotype.Text)
-                 main.mnuClose.PerformClick()
-                 main.Close()
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub NoAnalysesOrZeroSumLeaveCalcShut()
-        OnUi(Sub()
-                 Dim main As frmMain = OpenMain(NewDbFile())
-                 Using d As New Dialogs()
-                     main.mnuRock.PerformClick()
-                     Assert.Equal({"PetroExplorer: Анализы отсутствуют!"}, d.Seen)
-                 End Using
-                 main.MdiChildren.OfType(Of frmBrouser)().Single().btnRocks.PerformClick()
-                 Dim frm As frmRock = Application.OpenForms.OfType(Of frmRock)().Single()
-                 frm.btnOk.PerformClick()
-                 Assert.Equal("0,00", frm.txtSum.Text)
-                 Assert.False(frm.btnCalc.Enabled)
-                 frm.btnClose.PerformClick()
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -54,8 +54,7 @@ Public Class SelectionTests
                  frm.optShowView2.Checked = True
                  frm.btnRefresh.PerformClick()
                  Assert.Equal({"П-1", "П-3"}, Column(frm, "SampNo").Cast(Of String)())
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -82,8 +81,7 @@ Public Class SelectionTests
                  frm.optShowView1.Checked = True
                  frm.btnRefresh.PerformClick()
                  Assert.Equal({"Г-1", "Г-2", "Г-3"}, Column(frm, "AnlNo").Cast(Of String)())
-                 main.mnuClose.PerformClick()
-                 main.Close()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -59,8 +59,7 @@ Public Class SensorTests
     ''' <summary>Closes the database and the main window, so the next test starts a fresh one.</summary>
     Private Shared Sub CloseDb()
         Dim main As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
-        main.mnuClose.PerformClick()
-        main.Close()
+        CloseAll()
     End Sub
 
     <Fact>

@@ -67,4 +67,12 @@ Public Module TestDb
         Application.DoEvents()
         Return frm
     End Function
+
+    ''' <summary>Closes the database, the forms that are not the main window's children and the main window.</summary>
+    Public Sub CloseAll()
+        Global.PetroExplorer.My.MyProject.Forms.frmMain.mnuClose.PerformClick()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+    End Sub
 End Module
