@@ -111,6 +111,10 @@ Namespace ADODB
             End Get
         End Property
 
+        Shared Sub New()
+            SqliteFunction.RegisterFunction(GetType(JetLike))
+        End Sub
+
         Friend Shared Function SqliteConnectionString(ByVal connStr As String) As String
             Dim m As Match = Regex.Match(connStr, "Data Source\s*=\s*([^;]+)", RegexOptions.IgnoreCase)
             If Not m.Success Then Throw New ArgumentException("No Data Source in the connection string")
@@ -333,6 +337,22 @@ Namespace ADODB
             rowIds.RemoveAt(pos)
             deletedCurrent = True
         End Sub
+    End Class
+
+    ''' <summary>
+    ''' Jet's LIKE ignores the case of every letter, SQLite's only of Latin ones: this LIKE, added to
+    ''' every connection opened after the Recordset class is first used, matches % and _ ignoring
+    ''' case in any alphabet.
+    ''' </summary>
+    <SqliteFunction(Name:="like", Arguments:=2, FuncType:=FunctionType.Scalar)>
+    Public Class JetLike
+        Inherits SqliteFunction
+
+        Public Overrides Function Invoke(ByVal args() As Object) As Object
+            If IsDBNull(args(0)) OrElse IsDBNull(args(1)) Then Return DBNull.Value
+            Dim pattern As String = "^" & Regex.Escape(CStr(args(0))).Replace("%", ".*").Replace("_", ".") & "$"
+            Return Regex.IsMatch(CStr(args(1)), pattern, RegexOptions.IgnoreCase Or RegexOptions.Singleline)
+        End Function
     End Class
 
 End Namespace

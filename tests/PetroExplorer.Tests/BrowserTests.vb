@@ -121,7 +121,8 @@ Public Class BrowserTests
                  AddSample(b, "К-2", "Карелия, Беломорье", "гранулит")
                  AddSample(b, "К-3", "Кольский", "эклогит")
                  b.btnFirst.PerformClick()
-                 b.txtSearch.Text = "Беломор"
+                 ' As in Jet, LIKE ignores the case of Cyrillic letters.
+                 b.txtSearch.Text = "беломор"
                  b.btnSearch.PerformClick()
                  Assert.Equal("Запись:1  из 1", b.txtRecPos.Text)
                  Assert.Equal("К-2", b.txtSampNo.Text)
