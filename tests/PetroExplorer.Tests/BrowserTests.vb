@@ -39,11 +39,6 @@ Public Class BrowserTests
         End Using
     End Function
 
-    ''' <summary>A control of a form that the test knows only as a Form.</summary>
-    Private Shared Function Ctl(ByVal frm As Form, ByVal name As String) As Control
-        Return CType(frm.GetType().GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(frm), Control)
-    End Function
-
     Friend Shared Function Counts(ByVal b As frmBrouser) As String
         Return String.Join(" ", b.txtNGarn.Text, b.txtNAmf.Text, b.txtNPyr.Text, b.txtNFs.Text, b.txtNMic.Text, b.txtNRocks.Text, b.txtNnoname.Text)
     End Function

@@ -53,12 +53,6 @@ Public Class DiagramEditorTests
         Return main.MdiChildren.OfType(Of frmDgrmEdit)().Single()
     End Function
 
-    ''' <summary>Closes the database and the main window, so the next test starts a new one.</summary>
-    Private Shared Sub CloseDb()
-        Dim main As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
-        CloseAll()
-    End Sub
-
     ''' <summary>Presses a button and answers any message it shows; returns what was shown.</summary>
     Private Shared Function Press(ByVal b As Button) As List(Of String)
         Using d As New Dialogs(DialogResult.OK)
@@ -109,7 +103,7 @@ Public Class DiagramEditorTests
                      Dim c As Color = PixelAt(img, p1)
                      Assert.True(c.R > 180 AndAlso c.G < 60 AndAlso c.B < 60, c.ToString())
                  End Using
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -127,7 +121,7 @@ Public Class DiagramEditorTests
                  Dim toPoint = Function(x As Double, y As Double) New Point(CInt(45 + x / 0.407 * w), CInt(45 + h - y / (0.4375 * 1.1) * h))
                  Assert.Equal(Red, PixelAt(f.pbDgrm.Image, toPoint(0.238, 6.1 / 29.5)))
                  Assert.Equal(Red, PixelAt(f.pbDgrm.Image, toPoint(0.37, 9.8 / 22.4)))
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -147,7 +141,7 @@ Public Class DiagramEditorTests
                  f.cmbMark.SelectedIndex = 6     ' 7 - Romb Blue
                  Assert.Empty(Press(f.btnReDraw))
                  Assert.Equal(Blue, PixelAt(f.pbDgrm.Image, p2))
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

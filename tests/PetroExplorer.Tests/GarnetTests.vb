@@ -119,7 +119,7 @@ Friend Module CalcForms
     ''' <summary>Clicks the browser's button for a mineral and returns the form it opened.</summary>
     Function FromBrowser(Of T As Form)(ByVal button As String) As T
         Dim br As frmBrouser = Application.OpenForms.OfType(Of frmBrouser)().Single()
-        CType(br.Controls.Find(button, True)(0), Button).PerformClick()
+        CType(Ctl(br, button), Button).PerformClick()
         Return Application.OpenForms.OfType(Of T)().Single()
     End Function
 
@@ -127,7 +127,7 @@ Friend Module CalcForms
     Sub Fill(ByVal f As Form, ByVal values As String)
         Dim v() As String = values.Split(" "c)
         For i As Integer = 0 To v.Length - 1
-            f.Controls.Find("txtInput" & (i + 1), True)(0).Text = v(i)
+            Ctl(f, "txtInput" & (i + 1)).Text = v(i)
         Next
     End Sub
 

@@ -9,7 +9,7 @@ Public Class OtherMineralTests
         main.MdiChildren.OfType(Of frmBrouser)().Single().btnNoname.PerformClick()
         Dim frm As frmNoname = Application.OpenForms.OfType(Of frmNoname)().Single()
         For i As Integer = 1 To 12
-            frm.Controls.Find("txtInput" & i, True).Single().Text = Oxides(i - 1)
+            Ctl(frm, "txtInput" & i).Text = Oxides(i - 1)
         Next
         frm.txtOcalc.Text = "4"
         frm.btnOk.PerformClick()
@@ -44,11 +44,11 @@ Public Class OtherMineralTests
                                 Tuple.Create("btnFs", GetType(frmFs), "txtInput7"), Tuple.Create("btnMic", GetType(frmMic), "txtInput9"),
                                 Tuple.Create("btnAmf", GetType(frmAmf), "txtInput9")}
                      Dim frm As frmNoname = Typed(main)
-                     CType(frm.Controls.Find(c.Item1, True).Single(), Button).PerformClick()
+                     CType(Ctl(frm, c.Item1), Button).PerformClick()
                      Assert.True(frm.IsDisposed)
                      Dim opened As Form = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType() Is c.Item2)
-                     Assert.Equal("Запись:1  из 1", opened.Controls.Find("txtRecPos", True).Single().Text)
-                     Assert.Equal({"40", "46,5"}, {opened.Controls.Find("txtInput1", True).Single().Text, opened.Controls.Find(c.Item3, True).Single().Text})
+                     Assert.Equal("Запись:1  из 1", Ctl(opened, "txtRecPos").Text)
+                     Assert.Equal({"40", "46,5"}, {Ctl(opened, "txtInput1").Text, Ctl(opened, c.Item3).Text})
                      opened.Close()
                  Next
                  CloseAll()
@@ -60,11 +60,11 @@ Public Class OtherMineralTests
         OnUi(Sub()
                  Dim br As frmBrouser = OpenMain(NewDbFile()).MdiChildren.OfType(Of frmBrouser)().Single()
                  For Each button As String In {"btnFs", "btnMic", "btnRocks", "btnNoname"}
-                     CType(br.Controls.Find(button, True).Single(), Button).PerformClick()
+                     CType(Ctl(br, button), Button).PerformClick()
                      Dim frm As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                     CType(frm.Controls.Find("btnOk", True).Single(), Button).PerformClick()
-                     Assert.Equal("0,00", frm.Controls.Find("txtSum", True).Single().Text)
-                     Assert.False(frm.Controls.Find("btnCalc", True).Single().Enabled)
+                     CType(Ctl(frm, "btnOk"), Button).PerformClick()
+                     Assert.Equal("0,00", Ctl(frm, "txtSum").Text)
+                     Assert.False(Ctl(frm, "btnCalc").Enabled)
                      frm.Close()
                  Next
                  CloseAll()

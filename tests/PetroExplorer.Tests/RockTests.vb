@@ -2,10 +2,6 @@ Imports PetroExplorer
 
 Public Class RockTests
 
-    Private Shared Function Box(ByVal frm As Form, ByVal name As String) As Control
-        Return frm.Controls.Find(name, True).Single()
-    End Function
-
     <Fact>
     Public Sub CalcGivesModulesNormDensityAndLiquidusThatReopen()
         OnUi(Sub()
@@ -15,7 +11,7 @@ Public Class RockTests
                  ' SiO2 … P2O5, H2O+, H2O-, then CO2, SO3, S, F, Cl, Sr, Ba, Ni, Cr at 0, Zr 150 ppm, other 0.
                  Dim oxides() As String = {"50", "1,5", "15", "3", "8", "0,2", "7", "10", "2,5", "0,9", "0,2", "0,5", "0,1"}
                  For i As Integer = 1 To 24
-                     Box(frm, "txtInput" & i).Text = If(i <= 13, oxides(i - 1), If(i = 23, "150", "0"))
+                     Ctl(frm, "txtInput" & i).Text = If(i <= 13, oxides(i - 1), If(i = 23, "150", "0"))
                  Next
                  frm.btnOk.PerformClick()
                  Assert.Equal("98,92", frm.txtSum.Text)
@@ -34,13 +30,13 @@ Public Class RockTests
                  Dim expected As New List(Of String)({"0,55", "0,10", "1,10", "0,36", "0,23", "0,30", "2,78", "2,67", "3,40", "25,23", "53,84", "60,93", "68,85"})
                  expected.AddRange(norm)
                  expected.AddRange({"3,02", "54,37", "1203,50"})
-                 Dim shown As List(Of String) = names.Select(Function(n) Box(frm, n).Text).ToList()
+                 Dim shown As List(Of String) = names.Select(Function(n) Ctl(frm, n).Text).ToList()
                  Assert.Equal(expected, shown)
                  Assert.Equal("Гипергидролизат", frm.txtLitotype.Text)
                  frm.btnClose.PerformClick()
                  main.mnuRock.PerformClick()
                  frm = Application.OpenForms.OfType(Of frmRock)().Single()
-                 Assert.Equal(shown.Select(Function(t) CDbl(t)), names.Select(Function(n) CDbl(Box(frm, n).Text)))
+                 Assert.Equal(shown.Select(Function(t) CDbl(t)), names.Select(Function(n) CDbl(Ctl(frm, n).Text)))
                  Assert.Equal("Гипергидролизат", frm.txtLitotype.Text)
                  CloseAll()
              End Sub)

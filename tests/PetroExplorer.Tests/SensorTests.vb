@@ -56,12 +56,6 @@ Public Class SensorTests
         Assert.InRange(CDbl(box.Text), expected - 0.02, expected + 0.02)
     End Sub
 
-    ''' <summary>Closes the database and the main window, so the next test starts a fresh one.</summary>
-    Private Shared Sub CloseDb()
-        Dim main As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
-        CloseAll()
-    End Sub
-
     <Fact>
     Public Sub GrtHblBrowsesAndGivesSixTemperatures()
         OnUi(Sub()
@@ -82,7 +76,7 @@ Public Class SensorTests
                  f.btnInfo2.PerformClick()
                  Dim info = Global.PetroExplorer.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmInfo)().Single()
                  Assert.StartsWith("Krogh Ravna, E.J. Distribution of Fe2+ and Mg", info.txtInfo.Text)
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -96,7 +90,7 @@ Public Class SensorTests
                  Near(812.59, f.txtT1) : Near(542.24, f.txtT2) : Near(652.25, f.txtT3) : Near(500.13, f.txtT4)
                  Near(626.8, f.txtTmid)
                  Assert.Equal("Ok!", f.lblMist1.Text)
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -111,7 +105,7 @@ Public Class SensorTests
                  Assert.Equal("Ok!", f.lblMist2.Text)
                  ' (T2 + T3 + T4) / 3
                  Near(698.22, f.txtTmid)
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -123,7 +117,7 @@ Public Class SensorTests
                  f.btnCalc.PerformClick()
                  Near(739.5, f.txtT1)
                  Assert.Equal("Ok!", f.lblMist.Text)
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -134,7 +128,7 @@ Public Class SensorTests
                  f.btnCalc.PerformClick()
                  Near(724.74, f.txtT1)
                  Assert.Equal("Ok!", f.lblMist.Text)
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -147,7 +141,7 @@ Public Class SensorTests
                  Near(767.16, f.txtT1) : Near(730.47, f.txtT2) : Near(701.11, f.txtT3) : Near(558.57, f.txtT4)
                  Near(689.33, f.txtTmid)
                  Assert.Equal("Рассчитано по 4 значениям", f.lblMist3.Text)
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 
@@ -158,7 +152,7 @@ Public Class SensorTests
                  f.btnCalc.PerformClick()
                  Near(6.14, f.txtP1) : Near(6.38, f.txtP2) : Near(6.26, f.txtPmid)
                  Assert.Equal("Точность +/- 0.5 kbar", f.lblMist.Text)
-                 CloseDb()
+                 CloseAll()
              End Sub)
     End Sub
 End Class

@@ -68,6 +68,11 @@ Public Module TestDb
         Return frm
     End Function
 
+    ''' <summary>A control of a form that the test knows only as a Form.</summary>
+    Public Function Ctl(ByVal frm As Form, ByVal name As String) As Control
+        Return frm.Controls.Find(name, True).Single()
+    End Function
+
     ''' <summary>Closes the database, the forms that are not the main window's children and the main window.</summary>
     Public Sub CloseAll()
         Global.PetroExplorer.My.MyProject.Forms.frmMain.mnuClose.PerformClick()
