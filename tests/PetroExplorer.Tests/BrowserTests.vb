@@ -32,6 +32,20 @@ Public Class BrowserTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A new database with a second sample, current in the browser, holding these analyses by type
+    ''' (1..7); the first sample holds one of each.
+    ''' </summary>
+    Private Shared Function TwoSamples(ByVal second As Integer()) As frmBrouser
+        Dim file As String = NewDbFile()
+        Dim b As frmBrouser = Browser(OpenMain(file))
+        AddSample(b, "К-2", "", "")
+        AddAnalyses(file, 1, {1, 1, 1, 1, 1, 1, 1})
+        AddAnalyses(file, 2, second)
+        b.btnLast.PerformClick()
+        Return b
+    End Function
+
     Private Shared Function Scalar(ByVal file As String, ByVal sql As String) As Object
         Using cn As New SqliteConnection("Data Source=" & file), cmd As New SqliteCommand(sql, cn)
             cn.Open()
@@ -140,17 +154,11 @@ Public Class BrowserTests
     <Fact>
     Public Sub MineralButtonsOpenTheCurrentSamplesAnalyses()
         OnUi(Sub()
-                 Dim file As String = NewDbFile()
-                 Dim main As frmMain = OpenMain(file)
-                 Dim b As frmBrouser = Browser(main)
-                 AddSample(b, "К-2", "", "")
-                 AddAnalyses(file, 1, {1, 1, 1, 1, 1, 1, 1})
-                 AddAnalyses(file, 2, {2, 3, 4, 5, 6, 7, 8})
-                 b.btnLast.PerformClick()
+                 Dim b As frmBrouser = TwoSamples({2, 3, 4, 5, 6, 7, 8})
                  Dim buttons As Button() = {b.btnGarn, b.btnAmf, b.btnPyr, b.btnFs, b.btnMic, b.btnRocks, b.btnNoname}
                  For t As Integer = 1 To 7
                      buttons(t - 1).PerformClick()
-                     Dim frm As Form = main.MdiChildren.Single(Function(f) f IsNot b)
+                     Dim frm As Form = b.MdiParent.MdiChildren.Single(Function(f) f IsNot b)
                      ' The current sample has t + 1 analyses of the type, the other sample one.
                      Assert.Equal("Запись:1  из " & (t + 1), Ctl(frm, "txtRecPos").Text)
                      Assert.True(Ctl(frm, "btnAdNew").Visible And Ctl(frm, "btnDel").Visible, frm.Name)
@@ -163,17 +171,11 @@ Public Class BrowserTests
     <Fact>
     Public Sub SensorsListOpensTheChosenSensorOnTheSample()
         OnUi(Sub()
-                 Dim file As String = NewDbFile()
-                 Dim main As frmMain = OpenMain(file)
-                 Dim b As frmBrouser = Browser(main)
-                 AddSample(b, "К-2", "", "")
-                 AddAnalyses(file, 1, {1, 1, 1, 1, 1, 1, 1})
-                 AddAnalyses(file, 2, {2, 0, 3, 0, 0, 0, 0})
-                 b.btnLast.PerformClick()
+                 Dim b As frmBrouser = TwoSamples({2, 0, 3, 0, 0, 0, 0})
                  Assert.Equal({"Доступные сенсоры", "Grt-Pxn геотермометр"}, b.cmbTerm.Items.Cast(Of String)())
                  b.cmbTerm.SelectedIndex = 1
                  b.btnSens.PerformClick()
-                 Dim t As frmGrtPxnTerm = main.MdiChildren.OfType(Of frmGrtPxnTerm)().Single()
+                 Dim t As frmGrtPxnTerm = b.MdiParent.MdiChildren.OfType(Of frmGrtPxnTerm)().Single()
                  Assert.Equal("Запись:1  из 2", t.txtRecPosGrt.Text)
                  CloseAll()
              End Sub)
