@@ -54,8 +54,6 @@ Partial Public Class frmAmf
     ''' </summary>
     Private Sub btnCalc_Click(ByVal sender As System.Object, _
                                     ByVal e As System.EventArgs) Handles btnCalc.Click
-        'контроль
-        fec = fec + feic * 0.91
         'шаг №1
         'молекулярные количества
         Dim molSi, molTi, molAl, molCr, molV, molFe, molMn, molMg, molCa, molNa, molK, molBa, molF, molCl, molOH As Single
@@ -66,7 +64,7 @@ Partial Public Class frmAmf
         molAl = alc / 50.97
         molCr = crc / 76
         molV = vc / 74.95
-        molFe = fec / 71.94
+        molFe = (fec + feic * 0.91) / 71.94
         molMn = mnc / 70.93
         molMg = mgc / 40.32
         molCa = cac / 56.08

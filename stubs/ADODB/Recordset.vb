@@ -234,6 +234,8 @@ Namespace ADODB
             Dim v As Object = CurrentRow()(i)
             If TypeOf v Is Long AndAlso columnTypes(i).Contains("INT") Then Return CInt(v)
             If columnTypes(i).Contains("BOOL") AndAlso Not IsDBNull(v) Then Return Convert.ToBoolean(v)
+            ' SQLite stores a NaN as NULL; every number column defaults to 0, so NULL there was a NaN, which Jet keeps.
+            If IsDBNull(v) AndAlso columnTypes(i).Contains("DOUB") Then Return Double.NaN
             Return v
         End Function
 

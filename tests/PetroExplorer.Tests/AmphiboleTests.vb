@@ -32,4 +32,20 @@ Public Class AmphiboleTests
                  CloseAll()
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub CalcPressedAgainGivesTheSameFormula()
+        OnUi(Sub()
+                 OpenMain(NewDbFile())
+                 Dim f As frmAmf = CalcForms.FromBrowser(Of frmAmf)("btnAmf")
+                 CalcForms.Fill(f, "40,5 1,2 12,5 0 0 4,5 12 0,2 9,5 11,5 0 2,2 1,5 0 0 0 0")
+                 f.btnOk.PerformClick()
+                 Dim results = Function() {f.txtSi.Text, f.txtAliv.Text, f.txtFei.Text, f.txtFe.Text, f.txtMg.Text, f.txtTot.Text}
+                 f.btnCalc.PerformClick()
+                 Dim first As String() = results()
+                 f.btnCalc.PerformClick()
+                 Assert.Equal(first, results())
+                 CloseAll()
+             End Sub)
+    End Sub
 End Class

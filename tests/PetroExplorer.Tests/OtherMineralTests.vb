@@ -70,4 +70,25 @@ Public Class OtherMineralTests
                  CloseAll()
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub NotANumberIsSavedAndShownAgain()
+        OnUi(Sub()
+                 Dim main As frmMain = OpenMain(NewDbFile())
+                 main.MdiChildren.OfType(Of frmBrouser)().Single().btnNoname.PerformClick()
+                 Dim frm As frmNoname = Application.OpenForms.OfType(Of frmNoname)().Single()
+                 ' A quartz: no Fe, Mg, Mn or Ca, so each X is 0/0.
+                 frm.txtInput1.Text = "99,6"
+                 frm.txtInput2.Text = "0,1"
+                 frm.txtOcalc.Text = "2"
+                 frm.btnOk.PerformClick()
+                 frm.btnCalc.PerformClick()
+                 frm.btnClose.PerformClick()
+                 main.mnuNoname.PerformClick()
+                 frm = Application.OpenForms.OfType(Of frmNoname)().Single()
+                 Assert.Equal("1", frm.txtSi.Text)
+                 Assert.All({frm.txtXfe, frm.txtXmg, frm.txtXmn, frm.txtXca}, Sub(box) Assert.Equal(CStr(Double.NaN), box.Text))
+                 CloseAll()
+             End Sub)
+    End Sub
 End Class
