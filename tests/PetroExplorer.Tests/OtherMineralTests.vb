@@ -75,11 +75,9 @@ Public Class OtherMineralTests
     Public Sub NotANumberIsSavedAndShownAgain()
         OnUi(Sub()
                  Dim main As frmMain = OpenMain(NewDbFile())
-                 main.MdiChildren.OfType(Of frmBrouser)().Single().btnNoname.PerformClick()
-                 Dim frm As frmNoname = Application.OpenForms.OfType(Of frmNoname)().Single()
+                 Dim frm As frmNoname = CalcForms.FromBrowser(Of frmNoname)("btnNoname")
                  ' A quartz: no Fe, Mg, Mn or Ca, so each X is 0/0.
-                 frm.txtInput1.Text = "99,6"
-                 frm.txtInput2.Text = "0,1"
+                 CalcForms.Fill(frm, "99,6 0,1")
                  frm.txtOcalc.Text = "2"
                  frm.btnOk.PerformClick()
                  frm.btnCalc.PerformClick()
