@@ -71,12 +71,12 @@ Module DgrmEdit
             arParam(curNum) = prmName
 
 
-            ' Each pass reduces every occurrence of one operator, left to right, before the next
-            ' operator is looked at, so the order is *, then /, then +, then -. For "8/2*2" the
-            ' product is taken first, giving 8/4 = 2. For "5-2+1" the sum is taken first, giving
-            ' 5-3 = 2.
+            ' The first pass reduces * and / together, left to right, and the third pass reduces
+            ' + and - together, left to right; the other passes then find nothing left. For "8/2*2"
+            ' the quotient is taken first, giving 4*2 = 8. For "5-2+1" the difference is taken
+            ' first, giving 3+1 = 4.
             For i = 1 To 4          'операции выполняются от последней к первой:
-                'т.е.сначала умножения, затем  деления; затем сложения и затем вычитания
+                'т.е.сначала умножения и деления, затем сложения и вычитания, слева направо
                 Select Case i
                     Case 1
                         charOp = opMult
@@ -89,8 +89,9 @@ Module DgrmEdit
                 End Select
                 'для тек. opPlus перечень текущих операций выполняются последовательно
                 For j = 1 To curNum - 1
-                    If arParam(j) = charOp Then     'тек. операция начинает выполняться
-                        curOp = charOp
+                    If arParam(j) = charOp Or (i = 1 And arParam(j) = opDivide) _
+                            Or (i = 3 And arParam(j) = opMinus) Then     'тек. операция начинает выполняться
+                        curOp = arParam(j)
                         Select Case curOp
                             Case opMult
                                 ' The result goes back into the left operand's slot as a string.
@@ -181,7 +182,7 @@ Module DgrmEdit
 
             'последняя строка - равняется последнему параметру
             ReDim Preserve arParam(curNum)
-            arParam(curNum) = prmName
+            arParam(curNum) = Trim(prmName)
             'новый массив для сохранения названий вводимых параметров
             For j = 0 To UBound(arParam)
                 'имя большей оси
