@@ -90,7 +90,9 @@ Module Diagramm
         ' SetBgIm False.
         If SetBgIm Then
             ' Image.FromFile throws if the file is missing.
+            Dim oldPic As Image = picdiag
             picdiag = Image.FromFile(ImagePath & ns)
+            If oldPic IsNot Nothing Then oldPic.Dispose()
         End If
     End Sub
     ''' <summary>
