@@ -130,9 +130,13 @@ Partial Public Class frmAmf
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         frmMain.tslblInfo.Text = "Выход из расчетного модуля амфиболов выполнен"
-        ' The recordset is closed only on this path.
+        ' The recordset is closed here; any other way of closing the form closes it in FormClosed.
         rsAmf.Close()
         Me.Close()
+    End Sub
+
+    Private Sub frmAmf_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        If (rsAmf.State And ObjectStateEnum.adStateOpen) <> 0 Then rsAmf.Close()
     End Sub
 
 

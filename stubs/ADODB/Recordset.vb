@@ -24,6 +24,17 @@ Namespace ADODB
         adAffectCurrent = 1
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
+    Public Enum EditModeEnum
+        adEditNone = 0
+        adEditInProgress = 1
+        adEditAdd = 2
+    End Enum
+
     ''' <summary>One column of the current row; Value reads and writes that row's value.</summary>
     Public Class Field
         Private ReadOnly rs As Recordset
@@ -168,6 +179,24 @@ Namespace ADODB
             rows.Clear()
             rowIds.Clear()
             editRow = Nothing
+        End Sub
+
+        Public ReadOnly Property State() As Integer
+            Get
+                Return If(isOpen, ObjectStateEnum.adStateOpen, ObjectStateEnum.adStateClosed)
+            End Get
+        End Property
+
+        Public ReadOnly Property EditMode() As EditModeEnum
+            Get
+                If editRow Is Nothing Then Return EditModeEnum.adEditNone
+                Return If(editNew, EditModeEnum.adEditAdd, EditModeEnum.adEditInProgress)
+            End Get
+        End Property
+
+        Public Sub CancelUpdate()
+            editRow = Nothing
+            changed.Clear()
         End Sub
 
         ' As in ADO, a deleted row stays current (neither BOF nor EOF) until the next move.
