@@ -862,6 +862,11 @@ Partial Public Class frmAmf
         ' The card is always a single page. Rows below the bottom margin are not carried over to a
         ' second page.
         e.HasMorePages = False
+
+        FontTitle.Dispose()
+        FontSub.Dispose()
+        FontTable.Dispose()
+        FontHead.Dispose()
     End Sub
 
     Private Sub btnPrint_Click_1(ByVal sender As Object, _
@@ -884,6 +889,7 @@ Partial Public Class frmAmf
         AddHandler Me.PrintCard.PrintPage, AddressOf Me.PrintCardPage
         pvw.Document = Me.PrintCard
         pvw.ShowDialog()
+        pvw.Dispose()
     End Sub
 
     Private Sub btnSetPrint_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSetPrint.Click
