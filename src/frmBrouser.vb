@@ -266,7 +266,7 @@ Public Class frmBrouser
                 If rsCom.RecordCount > 0 Then
                     rsCom.Delete(ADODB.AffectEnum.adAffectCurrent)
                     rsCom.MoveNext()
-                    If rsCom.BOF Then
+                    If rsCom.EOF Then
                         eof = True
                         Exit Do
                     End If
@@ -282,6 +282,8 @@ Public Class frmBrouser
                 ' gone.
                 If .RecordCount = 1 Then
                     btnDel.Enabled = False
+                    CurrentRecord()
+                    InitSens()
                 Else
                     .Delete(ADODB.AffectEnum.adAffectCurrent)
                     .MoveNext()
@@ -312,6 +314,7 @@ Public Class frmBrouser
     End Sub
 
     Private Sub frmBrouser_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsSamp IsNot Nothing AndAlso rsSamp.State = ADODB.ObjectStateEnum.adStateOpen Then rsSamp.Close()
         frmMain.tsbtnSampBr.Checked = False
         frmMain.tslblInfo.Text = "Закрытие каталога образцов"
     End Sub
