@@ -342,11 +342,12 @@ Partial Public Class frmGarnet
     End Sub
 
     ''' <summary>
-    ''' CSng is applied to every input box, so an empty or non-numeric box raises an error before
-    ''' anything is summed or saved.
+    ''' CSng is applied to every input box, so an empty or non-numeric box shows a warning and
+    ''' stops the handler before anything is summed or saved.
     ''' </summary>
     Private Sub btnOk_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnOk.Click
         With Me
+            Try
             sic = CSng(.txtInput1.Text)
             tic = CSng(.txtInput2.Text)
             alc = CSng(.txtInput3.Text)
@@ -358,6 +359,11 @@ Partial Public Class frmGarnet
             cac = CSng(.txtInput9.Text)
             nac = CSng(.txtInput10.Text)
             kc = CSng(.txtInput11.Text)
+            Catch ex As InvalidCastException
+                strMsg = "Некорректные данные в полях ввода!"
+                MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Exit Sub
+            End Try
             totalc = sic + tic + alc + crc + feic + fec + mnc + mgc + cac + nac + kc
             .txtSum.Text = Format(totalc, "0.00")
             ' The threshold is strictly greater than 50. Inputs summing to 50.00 are refused,
