@@ -841,6 +841,11 @@ End Sub
         e.Graphics.DrawString(temp, newFontItalic, Brushes.Black, x, y)
 
 
+        newFont.Dispose()
+        newFontItalic.Dispose()
+        newFont1.Dispose()
+        newFontBold.Dispose()
+
         e.HasMorePages = False
 
     End Sub
