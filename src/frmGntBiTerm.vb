@@ -53,6 +53,7 @@ Public Class frmGntBiTerm
 
         ' Moving past either end sets BOF or EOF, and this steps back onto the first or last
         ' record. An empty table has no record to read.
+        If rsGarn.BOF AndAlso rsGarn.EOF Then Exit Sub
         If rsGarn.BOF Then rsGarn.MoveFirst()
         If rsGarn.EOF Then rsGarn.MoveLast()
 
@@ -83,6 +84,7 @@ Public Class frmGntBiTerm
 
         Dim rsSampMic As Recordset
 
+        If rsMic.BOF AndAlso rsMic.EOF Then Exit Sub
         If rsMic.BOF Then rsMic.MoveFirst()
         If rsMic.EOF Then rsMic.MoveLast()
 
@@ -186,7 +188,11 @@ Public Class frmGntBiTerm
         FeBi = CSng(txtFeBi.Text)
         MgGrt = CSng(txtMgGrt.Text)
         MgBi = CSng(txtMgBi.Text)
-        P = CSng(txtP.Text)
+        If Not Single.TryParse(txtP.Text, P) Then
+            lblMist.ForeColor = Color.DarkRed
+            lblMist.Text = "Введите давление P"
+            Exit Sub
+        End If
 
         ' formulae
         Xmfg = MgGrt / (FeGrt + MgGrt)
