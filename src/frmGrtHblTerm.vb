@@ -188,7 +188,7 @@ Public Class frmGrtHblTerm
         Zs_grt = MgGrt / (feGrt + fei + MgGrt + MnGrt)
         Xp_hbl = MgHbl / (MgHbl + FeHbl)
         Xs_hbl = MgHbl / (FeHbl + feiHbl + MgHbl)
-        Zs_hbl = MgHbl / (FeHbl + feiHbl + MgHbl + MgHbl)
+        Zs_hbl = MgHbl / (FeHbl + feiHbl + MgHbl)
         Wp_grt = MnGrt / (feGrt + MnGrt + MgGrt + caGrt)
         W_grt = MnGrt / (feGrt + fei + MgGrt + MnGrt + caGrt)
         W_hbl = caGrt / (feGrt + MnGrt + MgGrt + caGrt)
@@ -210,7 +210,7 @@ Public Class frmGrtHblTerm
 
         ' W_grt counts Fe3 in its denominator and Wp_grt does not, so the two branches test
         ' different Mn fractions.
-        If W_grt <= 0.1 Then
+        If W_grt <= 0.1 And Wp_grt <= 0.1 Then
             T4 = ((2880 + 3280 * (Wp_hbl)) / (Math.Log(Ys_grt * Xp_hbl / Xs_grt / Ys_hbl) + 2.426)) - 273.15
             If T4 < 850 Then
                 T4 = T4 'пока выкл сравнение с опорными точками
@@ -259,6 +259,11 @@ Public Class frmGrtHblTerm
         rsGarn.Close()
         rsAmf.Close()
         Me.Close()
+    End Sub
+
+    Private Sub frmGrtHblTerm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsGarn IsNot Nothing AndAlso rsGarn.State <> ObjectStateEnum.adStateClosed Then rsGarn.Close()
+        If rsAmf IsNot Nothing AndAlso rsAmf.State <> ObjectStateEnum.adStateClosed Then rsAmf.Close()
     End Sub
 
 

@@ -70,8 +70,8 @@ Public Class SensorTests
                  f.txtP.Text = "5,5"
                  f.btnCalc.PerformClick()
                  Near(606.58, f.txtT1) : Near(554.94, f.txtT2) : Near(686.78, f.txtT3)
-                 Near(598.25, f.txtT4) : Near(589.06, f.txtT5) : Near(909.72, f.txtT6)
-                 Near(657.55, f.txtTmid)
+                 Near(598.25, f.txtT4) : Near(589.06, f.txtT5) : Near(630.27, f.txtT6)
+                 Near(610.98, f.txtTmid)
                  Assert.Equal("", f.lblMist.Text)
                  f.btnInfo2.PerformClick()
                  Dim info = Global.PetroExplorer.My.MyProject.Forms.frmMain.MdiChildren.OfType(Of frmInfo)().Single()
