@@ -53,6 +53,10 @@ Public Class frmGrtPxnTerm
       ' After MovePrevious or MoveNext passes an end, these two checks put the cursor back on the
       ' first or last row, so paging stops at the ends. With no rows both BOF and EOF are set, and
       ' MoveFirst raises an ADO error.
+      If rsGarn.BOF And rsGarn.EOF Then
+         Exit Sub
+      End If
+
       If rsGarn.BOF Then
          rsGarn.MoveFirst()
       End If
@@ -91,6 +95,10 @@ Public Class frmGrtPxnTerm
    Private Sub CurrentRecordPyr()
 
       Dim rsSampPyr As Recordset
+
+      If rsPyr.BOF And rsPyr.EOF Then
+         Exit Sub
+      End If
 
       If rsPyr.BOF Then
          rsPyr.MoveFirst()
@@ -208,8 +216,11 @@ Public Class frmGrtPxnTerm
       XFe2_C = CType(txtFeCpx.Text, Single)
       XMg_C = CType(txtMgCpx.Text, Single)
       ' CType parses by the current culture, and empty or non-numeric text raises
-      ' InvalidCastException.
-      P = CType(txtP.Text, Single)
+      ' InvalidCastException. The pressure is read with TryParse, which returns False instead.
+      If Not Single.TryParse(txtP.Text, P) Then
+         frmMain.tslblInfo.Text = "Не задано давление"
+         Exit Sub
+      End If
       '-------------------------------------
       ' Нормировка
       Alph1 = Xca_G / (XFe_G + XMn_G + XMg_G + Xca_G)
@@ -229,7 +240,7 @@ Public Class frmGrtPxnTerm
       KtCorr = (XFe_G / XMg_G) / (XFe2_C / XMg_C)
       '-------------------------------
       ' 1.
-      NumT1 = CType(1939.9 + 3270 * Alph1 - 1396 * Alph1 ^ 2 + 3319 * Alph3 - 3535 * Alph3 ^ 2 + 1105 * K1 - 3561 * K1 ^ 2 + 2324 * K1 ^ 3 + 169.4 * P, Single)
+      NumT1 = CType(1939.9 + 3270 * Alph1 - 1396 * Alph1 ^ 2 + 3319 * Alph3 - 3535 * Alph3 ^ 2 + 1105 * K1 - 3561 * K1 ^ 2 + 2324 * K1 ^ 3 + 169.4 * P / 10, Single)
       '-------------------------------
       ' 2.
       Kt = K5 * (1 - K1) / (1 - K5) / K1
@@ -291,6 +302,15 @@ Public Class frmGrtPxnTerm
       rsPyr.Close()
       Me.Close()
 
+   End Sub
+
+   Private Sub frmGrtPxnTerm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+      If rsGarn IsNot Nothing AndAlso (rsGarn.State And CInt(ObjectStateEnum.adStateOpen)) <> 0 Then
+         rsGarn.Close()
+      End If
+      If rsPyr IsNot Nothing AndAlso (rsPyr.State And CInt(ObjectStateEnum.adStateOpen)) <> 0 Then
+         rsPyr.Close()
+      End If
    End Sub
 
     Private Sub btnInfo1_Click(sender As System.Object, e As System.EventArgs) Handles btnInfo1.Click

@@ -87,8 +87,8 @@ Public Class SensorTests
                  Assert.Equal("0,05 0,25 0,7", f.txtFeiCpx.Text & " " & f.txtFeCpx.Text & " " & f.txtMgCpx.Text)
                  f.txtP.Text = "5,5"
                  f.btnCalc.PerformClick()
-                 Near(812.59, f.txtT1) : Near(542.24, f.txtT2) : Near(652.25, f.txtT3) : Near(500.13, f.txtT4)
-                 Near(626.8, f.txtTmid)
+                 Near(550.31, f.txtT1) : Near(542.24, f.txtT2) : Near(652.25, f.txtT3) : Near(500.13, f.txtT4)
+                 Near(561.23, f.txtTmid)
                  Assert.Equal("Ok!", f.lblMist1.Text)
                  CloseAll()
              End Sub)
@@ -98,13 +98,13 @@ Public Class SensorTests
     Public Sub GrtCpxOutOfRangeIsFlaggedAndLeftOutOfMean()
         OnUi(Sub()
                  Dim f = Open(Of frmGrtPxnTerm)(Sub(m) m.tsGrtCpxTerm.PerformClick())
-                 f.txtP.Text = "40"
+                 f.txtP.Text = "200"
                  f.btnCalc.PerformClick()
-                 Near(2640.6, f.txtT1)
+                 Near(1580.89, f.txtT1)
                  Assert.Equal("Недостоверно! Рабочий диапазон: 400<T<1500", f.lblMist1.Text)
                  Assert.Equal("Ok!", f.lblMist2.Text)
                  ' (T2 + T3 + T4) / 3
-                 Near(698.22, f.txtTmid)
+                 Near(1316.64, f.txtTmid)
                  CloseAll()
              End Sub)
     End Sub
