@@ -25,6 +25,7 @@ Public Class frmHblBar
         Dim rsSampHbl As ADODB.Recordset
         ' Keeps the cursor on a record: moving past either end leaves it on the first or last
         ' record.
+        If rsAmf.BOF And rsAmf.EOF Then Exit Sub
         If rsAmf.BOF Then rsAmf.MoveFirst()
         If rsAmf.EOF Then rsAmf.MoveLast()
 
@@ -40,8 +41,11 @@ Public Class frmHblBar
         sqlSampHbl = "Select * from Samples where Cod="
         sqlSampHbl &= sNoHbl
         rsSampHbl.Open(sqlSampHbl, strConnect, -1, -1)
-        txtSampNoHbl.Text = rsSampHbl.Fields("SampNo").Value
-        rsSampHbl.Close()
+        Try
+            txtSampNoHbl.Text = rsSampHbl.Fields("SampNo").Value
+        Finally
+            rsSampHbl.Close()
+        End Try
 
         txtAnlNoHbl.Text = rsAmf.Fields("AnlNo").Value
         txtAlHbl.Text = rsAmf.Fields("CValue3").Value
