@@ -35,6 +35,7 @@ Public Class frmHblPlTerm
 
     Private Sub CurrentRecordHbl()
         Dim rsSampHbl As ADODB.Recordset
+        If rsAmf.BOF And rsAmf.EOF Then Exit Sub
         ' Prev/Next can leave the cursor on BOF or EOF. Stepping back onto the first or last row
         ' keeps the display on a real record, so the buttons simply stop at the ends.
         If rsAmf.BOF Then rsAmf.MoveFirst()
@@ -73,6 +74,7 @@ Public Class frmHblPlTerm
 
     Private Sub CurrentRecordFs()
         Dim rsSampFs As ADODB.Recordset
+        If rsFs.BOF And rsFs.EOF Then Exit Sub
         If rsFs.BOF Then rsFs.MoveFirst()
         If rsFs.EOF Then rsFs.MoveLast()
         nFs = rsFs.RecordCount
@@ -162,6 +164,7 @@ Public Class frmHblPlTerm
         Dim Tstr, smes1, smes2 As String
 
         ' CSng parses with the current culture and throws on empty or non-numeric text.
+        Try
         Fe3 = CSng(txtFeiHbl.Text)
         Fet = CSng(txtFeHbl.Text)
         Mg = CSng(txtMgHbl.Text)
@@ -178,6 +181,13 @@ Public Class frmHblPlTerm
         Na_Pl = CSng(txtNaPl.Text)
         K_Pl = CSng(txtKPl.Text)
         P = CSng(txtP.Text)
+        Catch ex As InvalidCastException
+            MsgBox("Проверьте введенные значения")
+            Exit Sub
+        Catch ex As OverflowException
+            MsgBox("Проверьте введенные значения")
+            Exit Sub
+        End Try
         ' These are scale factors to 13 cations (without Ca, Na, K) and to 15 cations (without Na,
         ' K). SiNorm applies their mean to Si. For example, factors 1.02 and 0.98 leave Si = 6.5
         ' unchanged.
@@ -240,7 +250,7 @@ checkB:
             'Вычисляем температуру T2
             If x_Na_Pl >= 0.5 Then Edponj = 3 Else Edponj = 12 * (2 * x_Na_Pl - 1) + 3
             kan = 27 * x_NaB * x_SiT1 * x_Ca_Pl / (64 * x_CaB * x_AlT1 * x_Na_Pl)
-            T2 = (78.44 + Edponj - 33.6 * x_NaB - (66.8 - 2.92 * P) * x_AlC + 78.5 * x_AlT1 + 9.4 * x_NaA) / (0.0721 - 0.0083144 * Math.Log(kan)) - 287
+            T2 = (78.44 + Edponj - 33.6 * x_NaB - (66.8 - 2.92 * P) * x_AlC + 78.5 * x_AlT1 + 9.4 * x_NaA) / (0.0721 - 0.0083144 * Math.Log(kan)) - 273.15
             n2 = 1
             'Вычисляем температуру T3
             If Ca + Na > 2 Then
@@ -304,6 +314,11 @@ checkB:
         rsFs.Close()
         rsAmf.Close()
         Me.Close()
+    End Sub
+
+    Private Sub frmHblPlTerm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsFs IsNot Nothing AndAlso (rsFs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then rsFs.Close()
+        If rsAmf IsNot Nothing AndAlso (rsAmf.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then rsAmf.Close()
     End Sub
 
     Private Sub btnInfo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo1.Click

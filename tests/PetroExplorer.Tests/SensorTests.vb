@@ -138,8 +138,8 @@ Public Class SensorTests
                  Dim f = Open(Of frmHblPlTerm)(Sub(m) m.mnuHblPlTerm.PerformClick())
                  f.txtP.Text = "5,5"
                  f.btnCalc.PerformClick()
-                 Near(767.16, f.txtT1) : Near(730.47, f.txtT2) : Near(701.11, f.txtT3) : Near(558.57, f.txtT4)
-                 Near(689.33, f.txtTmid)
+                 Near(767.16, f.txtT1) : Near(744.32, f.txtT2) : Near(701.11, f.txtT3) : Near(558.57, f.txtT4)
+                 Near(692.79, f.txtTmid)
                  Assert.Equal("Рассчитано по 4 значениям", f.lblMist3.Text)
                  CloseAll()
              End Sub)
