@@ -90,6 +90,12 @@ Public Class frmImp
         Else
             strMsg = "Файл не выбран"
             MessageBox.Show(strMsg)
+            btnGrt.Visible = False
+            btnAmf.Visible = False
+            btnPyr.Visible = False
+            btnFs.Visible = False
+            btnMic.Visible = False
+            btnNoname.Visible = False
         End If
     End Sub
     Private Sub txtInp_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
@@ -190,7 +196,7 @@ Public Class frmImp
         fCount = FreeFile()
 
         'открытие файла
-        Dim sr As StreamReader = New StreamReader(fName)
+        Using sr As StreamReader = New StreamReader(fName)
         sr.BaseStream.Seek(0, SeekOrigin.Begin)
 
         'чтение заголовка файла
@@ -255,6 +261,7 @@ Public Class frmImp
             dsTable.Rows.Add(drNew)
             imax += 1
         Loop
+        End Using
 
         Me.grdImp.DataSource = dsImp
         Me.grdImp.DataMember = "ImportAnalyses".ToString
@@ -418,6 +425,7 @@ Public Class frmImp
         rsImp.CursorType = ADODB.CursorTypeEnum.adOpenStatic
         rsImp.LockType = ADODB.LockTypeEnum.adLockOptimistic
         rsImp.Open(sqlImp, DbGuide.strConnect)
+        Try
 
         rsImp.AddNew()
         rsImp.Fields("SampType").Value = 1
@@ -469,7 +477,13 @@ Public Class frmImp
         DbGuide.strMsg = "Анализ импортирован как анализ граната"
         MsgBox(DbGuide.strMsg)
         frmMain.tslblInfo.Text = DbGuide.strMsg
-        rsImp.Close()
+        Catch ex As Exception
+            DbGuide.strMsg = "Ошибка импорта анализа"
+            MessageBox.Show(DbGuide.strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If rsImp.EditMode <> ADODB.EditModeEnum.adEditNone Then rsImp.CancelUpdate()
+            rsImp.Close()
+        End Try
     End Sub
 
     Private Sub btnAmf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAmf.Click
