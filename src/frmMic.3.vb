@@ -53,7 +53,7 @@ Partial Public Class frmMic
         If feic = 0 Then  'нет титрования Fe3+, тогда общее железо(пересчитанное) считаем за Fe2+
             'определение общего Fe2+ (fe) и Fe3+ (fei) по дефициту заряда в октаэдрах
             'остаток высвободившегося от На заряда *4
-            fei = 22 - 4 * (si + ti) - 3 * al - 3 * cr - 3 * v - 2 * (mn + mg + ca) - 2 * fec_n * f1 - nac_n * f1 - kc_n * f1
+            fei = 22 - 4 * (si + ti) - 3 * al - 3 * cr - 3 * v - 2 * (mn + mg + ca + ba) - 2 * fec_n * f1 - nac_n * f1 - kc_n * f1
             If fei < 0 Then fei = 0
             'работаем с Fe3+ :определяем его количество
             If (fec_n * f1 - fei) > 0 Then
@@ -68,6 +68,7 @@ Partial Public Class frmMic
 
         'расчитываем кол-во Аl в тетраэдрических позициях
         aliv = 4 - si
+        If aliv < 0 Then aliv = 0
         'расчитываем Al в октаэдрических позициях
         If si < 4 Then 'если Si меньше 4, значит есть Al в октаэдрической позиции, находим его количество
             ' Only Al left over after filling the tetrahedra goes octahedral. This is floored at
@@ -760,6 +761,11 @@ Partial Public Class frmMic
         ' The card is always a single page.
         e.HasMorePages = False
 
+        newFont.Dispose()
+        newFont2.Dispose()
+        newFont3.Dispose()
+        newFont4.Dispose()
+
     End Sub
 
 
@@ -784,6 +790,7 @@ Partial Public Class frmMic
 
         PrintPreview.Document = PrintCard
         PrintPreview.ShowDialog()
+        PrintPreview.Dispose()
     End Sub
 
     Private Sub btnSetPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetPrint.Click
