@@ -366,6 +366,8 @@ Partial Public Class frmNoname
         ' zero. Every field must parse, because CSng throws on empty or non-numeric text.
         If totalc > 0 Then
             btnCalc.Enabled = True
+        Else
+            btnCalc.Enabled = False
         End If
         ' This is the oxygen basis for normalisation. Values of zero or below are raised to 1, so
         ' the cation division always has a positive scale.
