@@ -404,6 +404,7 @@ Partial Public Class frmNoname
         e.Graphics.DrawString(str1, printTextFontItal, Brushes.Black, xPos, yPos)
 
         '      Конец
+        printHFont.Dispose() : printTextFontItal.Dispose() : printTextFont.Dispose() : printItemFont.Dispose()
         e.HasMorePages = False
     End Sub
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
@@ -422,6 +423,7 @@ Partial Public Class frmNoname
         AddHandler PrintCard.PrintPage, AddressOf PrintCardPage
         PrintPreviewDialog1.Document = PrintCard
         PrintPreviewDialog1.ShowDialog()
+        PrintPreviewDialog1.Dispose()
     End Sub
     Private Sub btnSetPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetPrint.Click
         ' Every click starts again from landscape with 1-inch margins, so choices from an earlier
