@@ -81,7 +81,7 @@ Partial Public Class frmPyr
 
         feim = fei - feit
         '---------------- mg,fe2+, ca рассчет, приведенный к 1-----
-        xmg = mg / (fe + mn + mg)
+        xmg = mg / (fe + ca + mg + mn)
         xca = ca / (fe + ca + mg + mn)
         xfe = fe / (fe + ca + mg + mn)
         xmn = mn / (fe + ca + mg + mn)
@@ -261,6 +261,8 @@ Partial Public Class frmPyr
                         Else
                             If (fe / Na1) > 0.5 Then
                                 Sort = "Космохлор" : td = 3
+                            Else
+                                Sort = "Не определен" : td = 3
                             End If
                         End If
                     End If
@@ -297,8 +299,8 @@ Partial Public Class frmPyr
         '------------type diagramm =2
         If td = 2 Then
             If (alvi = 0) Or (feim = 0) Then
-                jad = (2 * na) / (ca + mg + fe + (2 * na)) * 100
-                egir = (2 * na) / (ca + mg + fe + (2 * na)) * 100
+                jad = If(alvi = 0, 0, (2 * na) / (ca + mg + fe + (2 * na)) * 100)
+                egir = If(alvi = 0, (2 * na) / (ca + mg + fe + (2 * na)) * 100, 0)
                 cmf = (ca + mg + fe) / (ca + mg + fe + (2 * na)) * 100
             Else
                 ' The Na share is split between jad and egir in the ratio alvi:feim, so

@@ -24,7 +24,7 @@ Public Class PyroxeneTests
                  CalcForms.Near(1.912, f.txtSi) : CalcForms.Near(0.1531, f.txtAl) : CalcForms.Near(0.0229, f.txtFei)
                  CalcForms.Near(0.2405, f.txtFe) : CalcForms.Near(0.8019, f.txtMg) : CalcForms.Near(0.8072, f.txtCa)
                  CalcForms.Near(0.088, f.txtAliv) : CalcForms.Near(0.0651, f.txtAlvi) : CalcForms.Near(0.0229, f.txtFe2)
-                 CalcForms.Near(0.7646, f.txtXmg) : CalcForms.Near(0.4349, f.txtXca) : CalcForms.Near(-0.0227, f.txtDif)
+                 CalcForms.Near(0.432, f.txtXmg) : CalcForms.Near(0.4349, f.txtXca) : CalcForms.Near(-0.0227, f.txtDif)
                  CalcForms.Near(3.6248, f.txtMin1) : CalcForms.Near(4.7729, f.txtMin4) : CalcForms.Near(23.9289, f.txtMin7)
                  CalcForms.Near(47.9633, f.txtMin8) : CalcForms.Near(15.9035, f.txtMin9) : CalcForms.Near(100, f.txtSummin)
                  f.btnKlassif.PerformClick()
