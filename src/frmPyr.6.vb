@@ -595,6 +595,11 @@ Partial Public Class frmPyr
         e.Graphics.DrawString(Describe, fntListHead, Brushes.Black, xLabel, yLabel)
         e.HasMorePages = False
 
+        fntLabel.Dispose()
+        fntListHead.Dispose()
+        fntField.Dispose()
+        fntLabelSmall.Dispose()
+
     End Sub
 
     Private Sub btnPrevPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevPrint.Click
@@ -610,6 +615,7 @@ Partial Public Class frmPyr
         AddHandler PrintCard.PrintPage, AddressOf Me.PrintCardPage
         preView.Document = PrintCard
         preView.ShowDialog()
+        preView.Dispose()
 
     End Sub
 
