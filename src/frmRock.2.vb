@@ -134,11 +134,11 @@ Partial Public Class frmRock
             e.Handled = True
         End If
         ' The point is swapped for a comma, so the comma is the only decimal separator that
-        ' reaches the field. AppendText puts it at the end of the text, not at the caret.
+        ' reaches the field. It is put at the caret, replacing any selected text.
         If e.KeyChar = "." Then
             e.Handled = True
             if_Point = ","
-            txtBox.AppendText(if_Point)
+            txtBox.SelectedText = if_Point
         End If
     End Sub
     '-------------------------------------------------------------------------------
