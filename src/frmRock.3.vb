@@ -272,10 +272,11 @@ Partial Public Class frmRock
                             zrc
         txtSum.Text = Format(totalc, "0.00")
         ' btnCalc_Click divides by totalc, so the button is enabled only for a positive total.
-        ' This handler never disables it again.
+        ' Otherwise this handler disables it.
         If totalc > 0 Then
             btnCalc.Enabled = True
         Else
+            btnCalc.Enabled = False
         End If
         UpdateCurrentRecord()
         frmMain.tslblInfo.Text = "Подтверждение ввода данных"
