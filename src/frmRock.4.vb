@@ -212,12 +212,12 @@ Partial Public Class frmRock
             stage = 0
         End If
 
-        ' In stage 2, anh takes all of caAfterFl and thn takes the rest of mso; in stage 3, all of
+        ' In stage 2, thn takes all of naFree and anh takes the rest of mso; in stage 3, all of
         ' mso goes to anh.
         If stage = 3 Then
             anh = mso
         ElseIf stage = 2 Then
-            anh = caAfterFl
+            anh = mso - naFree
         Else
             anh = 0
         End If
@@ -600,7 +600,7 @@ Partial Public Class frmRock
         femAfterDi = femTotal - diTmp
 
         'баланс кремнезема
-        siBal1 = siFree - zrn - ks - an * 2 - ttnTmp - nms - ac * 4 - diTmp * 2 - femAfterDi - abTmp * 6 - ortTmp * 6 - woTmp
+        siBal1 = siFree - ks - an * 2 - ttnTmp - nms - ac * 4 - diTmp * 2 - femAfterDi - abTmp * 6 - ortTmp * 6 - woTmp
 
         ' siBal1 is the Si left once every provisional silicate takes its full share. A positive
         ' balance is qz. A negative one is paid back below by trading hy for ol, ttn for pv, ab
@@ -772,7 +772,7 @@ Partial Public Class frmRock
         End If
 
         If stage = 3 Then
-            lrnFromWo = woTmp
+            lrnFromWo = woTmp / 2
         ElseIf stage = 2 Then
             lrnFromWo = (woTmp - wo) / 2
         Else
@@ -893,7 +893,7 @@ Partial Public Class frmRock
         ' plag and diffInd are sums of masses, in the same units as normSum.
         plag = an + ab
         chrTotal = mchr + chrm
-        diffInd = qz + plag + ort + kls
+        diffInd = qz + ab + ort + ne + lc + kls
 
         'плотности
         densDi = CSng(mgRatio * 3.22 + (1 - mgRatio) * 3.56)

@@ -25,11 +25,11 @@ Public Class RockTests
                  names.AddRange({"txtDens", "txtDiffInd", "txtTIiq"})
                  Dim norm(31) As String
                  For i As Integer = 0 To 31 : norm(i) = "0,00" : Next
-                 norm(0) = "0,85" : norm(1) = "48,20" : norm(2) = "5,32" : norm(7) = "17,26" : norm(8) = "18,78"
-                 norm(16) = "2,85" : norm(17) = "4,35" : norm(19) = "0,46" : norm(20) = "0,03" : norm(31) = "98,11"
+                 norm(0) = "0,86" : norm(1) = "48,20" : norm(2) = "5,32" : norm(7) = "17,26" : norm(8) = "18,78"
+                 norm(16) = "2,85" : norm(17) = "4,35" : norm(19) = "0,46" : norm(20) = "0,03" : norm(31) = "98,12"
                  Dim expected As New List(Of String)({"0,55", "0,10", "1,10", "0,36", "0,23", "0,30", "2,78", "2,67", "3,40", "25,23", "53,84", "60,93", "68,85"})
                  expected.AddRange(norm)
-                 expected.AddRange({"3,02", "54,37", "1203,50"})
+                 expected.AddRange({"3,02", "27,33", "1203,50"})
                  Dim shown As List(Of String) = names.Select(Function(n) Ctl(frm, n).Text).ToList()
                  Assert.Equal(expected, shown)
                  Assert.Equal("Гипергидролизат", frm.txtLitotype.Text)
