@@ -1156,6 +1156,11 @@ Partial Public Class frmRock
         ' All content goes on one page. Anything laid out past the bottom margin is not carried
         ' over to a next page.
         e.HasMorePages = False
+
+        fCaption.Dispose()
+        fFieldName.Dispose()
+        fText.Dispose()
+        fLabel.Dispose()
     End Sub
 
 End Class
