@@ -17,6 +17,7 @@ Partial Public Class frmRock
         AddHandler PrintCard.PrintPage, AddressOf PrintCardPage
         PrintPreview.Document = PrintCard
         PrintPreview.ShowDialog()
+        PrintPreview.Dispose()
     End Sub
 
     Private Sub btnSetPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetPrint.Click
