@@ -95,10 +95,13 @@ Partial Public Class frmSelect
         cmdGetSelect = New OleDbCommand(strCommonFiltr, cnSelect)
         adSelectInfo.SelectCommand = cmdGetSelect
         cnSelect.Open()
-        ' Fill adds to whatever dsSelect already holds. The refresh button clears it first so the
-        ' old rows do not stay.
-        adSelectInfo.Fill(dsSelect)
-        cnSelect.Close()
+        Try
+            ' Fill adds to whatever dsSelect already holds. The refresh button clears it first so the
+            ' old rows do not stay.
+            adSelectInfo.Fill(dsSelect)
+        Finally
+            cnSelect.Close()
+        End Try
         dgvSelect.DataSource = dsSelect
         dgvSelect.DataMember = dsSelect.Tables(0).ToString
         ' Columns are styled only when present. Samples return Location and Descr1, and analyses
@@ -162,11 +165,17 @@ Partial Public Class frmSelect
             rsSelect.CursorType = CursorTypeEnum.adOpenStatic
             rsSelect.LockType = LockTypeEnum.adLockOptimistic
             rsSelect.Open(strCommonUpFlt, DbGuide.strConnect)
-            ' Slct goes through its string form, so "True" becomes True.
-            valSelect = CBool(rowSelect("Slct").ToString)
-            rsSelect.Fields("Slct").Value = valSelect
-            rsSelect.Update()
-            rsSelect.Close()
+            Try
+                ' Slct goes through its string form, so "True" becomes True.
+                valSelect = CBool(rowSelect("Slct").ToString)
+                rsSelect.Fields("Slct").Value = valSelect
+                rsSelect.Update()
+            Finally
+                If rsSelect.EditMode <> EditModeEnum.adEditNone Then
+                    rsSelect.CancelUpdate()
+                End If
+                rsSelect.Close()
+            End Try
         Next
         frmMain.tslblInfo.Text = "Изменения в выборке сохранены"
     End Sub
