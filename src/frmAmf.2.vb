@@ -204,12 +204,12 @@ Partial Public Class frmAmf
         End If
 
         ' A "." is always replaced by a comma, even when the flag already blocked the key.
-        ' AppendText adds the comma at the end of the text, not at the caret.
+        ' The comma goes in at the caret, in place of any selected text.
         Select Case e.KeyChar
             Case "."
                 e.Handled = True
                 c = ","
-                txt.AppendText(c)
+                txt.SelectedText = c
         End Select
 
     End Sub

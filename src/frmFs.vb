@@ -143,13 +143,13 @@ Public Class frmFs
 
         End If
 
-        ' The period is always swallowed, and a comma is appended at the end of the text
-        ' regardless of the caret. This test comes after the nonNumberEntered check, so it works
+        ' The period is always swallowed, and a comma is put in at the caret, in place of any
+        ' selected text. This test comes after the nonNumberEntered check, so it works
         ' even though the period key was marked as non-numeric.
         If (e.KeyChar = ".") Then
             e.Handled = True
             Dim Teg As String = ","
-            currentTextBox.AppendText(Teg)
+            currentTextBox.SelectedText = Teg
         End If
     End Sub
 

@@ -254,12 +254,12 @@ Partial Public Class frmGarnet
         Dim txtInp As TextBox = CType(sender, TextBox)
         Dim tsPoint As String
         If nonNumberEntered = True Then e.Handled = True
-        ' A typed period is replaced by a comma appended at the end of the text, not at the caret.
+        ' A typed period is replaced by a comma put in at the caret.
         ' Entered decimals therefore always carry a comma.
         If e.KeyChar = "." Then
             e.Handled = True
             tsPoint = ","
-            txtInp.AppendText(tsPoint)
+            txtInp.SelectedText = tsPoint
         End If
     End Sub
 

@@ -144,7 +144,7 @@ Public Class frmGntBiTerm
         If e.KeyChar = "." Then
             e.Handled = True
             value = ","
-            tBox.AppendText(value)
+            tBox.SelectedText = value
         End If
 
     End Sub

@@ -119,12 +119,11 @@ Public Class frmGrtHblTerm
             e.Handled = True
         End If
 
-        ' A typed point is swapped for a comma, and AppendText always adds it at the end of the
-        ' text, whatever the caret position.
+        ' A typed point is swapped for a comma, put in at the caret.
         If e.KeyChar = "." Then
             e.Handled = True
             Dim txt2 As String = ","
-            txt.AppendText(txt2)
+            txt.SelectedText = txt2
         End If
     End Sub
     Private Sub btnPrevGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevGrt.Click

@@ -167,10 +167,10 @@ Public Class frmGrtPxnTerm
 
       If e.KeyChar = "." Then
          e.Handled = True
-         ' A typed period is swallowed and a comma is appended at the end of the text. This
+         ' A typed period is swallowed and a comma is put in at the caret. This
          ' happens even for the main-keyboard period, which KeyDown already rejected.
          s = ","
-         txt.AppendText(s)
+         txt.SelectedText = s
       End If
    End Sub
 

@@ -125,7 +125,7 @@ Public Class frmHblPlTerm
         If e.KeyChar = Chr(46) Then
             e.Handled = True
             Separator = Chr(44)
-            txtBox.AppendText(Separator)
+            txtBox.SelectedText = Separator
             Exit Sub
         End If
 

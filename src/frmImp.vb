@@ -151,12 +151,11 @@ Public Class frmImp
             e.Handled = True
         End If
 
-        ' A typed "." becomes ",". AppendText adds it at the end of the text, not at the caret,
-        ' and ignores any selection.
+        ' A typed "." becomes ",", put in at the caret in place of any selected text.
         If CStr(e.KeyChar) = "." Then
             e.Handled = True
             rs = ","
-            tb.AppendText(rs)
+            tb.SelectedText = rs
         End If
     End Sub
 

@@ -196,11 +196,11 @@ Partial Public Class frmMic
         End If
         ' The decimal separator is stored as a comma. A typed "." becomes ",", for example "2",
         ' ".", "5" gives "2,5". This still happens when "." was flagged as non-numeric, and the
-        ' comma is always added at the end of the text, not at the caret.
+        ' comma is put in at the caret.
         If e.KeyChar = "." Then
             e.Handled = True
             mOut = ","
-            txtBox.AppendText(mOut)
+            txtBox.SelectedText = mOut
         End If
     End Sub
 

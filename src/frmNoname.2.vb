@@ -116,12 +116,12 @@ Partial Public Class frmNoname
             e.Handled = True
         End If
 
-        ' The numpad decimal point is dropped and a comma is added at the end of the text instead,
+        ' The numpad decimal point is dropped and a comma is put in at the caret instead,
         ' so every value uses the comma separator that the comma key also gives.
         If CStr(e.KeyChar) = "." Then  'num
             e.Handled = True
             dig = ","
-            txtDig.AppendText(dig)
+            txtDig.SelectedText = dig
             Exit Sub
         End If
 

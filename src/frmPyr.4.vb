@@ -306,12 +306,12 @@ Partial Public Class frmPyr
         If nonNumberEntered = True Then
             e.Handled = True
         End If
-        ' A typed "." becomes ",". It runs whatever the flag says and always appends at the end of
-        ' the text, not at the caret.
+        ' A typed "." becomes ",". It runs whatever the flag says and puts the comma in at the
+        ' caret.
         If e.KeyChar = "." Then
             e.Handled = True
             Dim txValue As String = ","
-            txt.AppendText(txValue)
+            txt.SelectedText = txValue
         End If
 
     End Sub
