@@ -14,8 +14,8 @@ Partial Public Class frmAmf
                                        ByVal e As System.EventArgs) Handles btnOk.Click
 
         ' Text is converted to Single implicitly, using the current culture's decimal separator.
-        ' Text that is not a number throws an InvalidCastException, and no field after the failing
-        ' one is read.
+        ' Text that is not a number shows a warning, and nothing is summed or saved.
+        Try
         sic = txtInput1.Text
         tic = txtInput2.Text
         alc = txtInput3.Text
@@ -33,15 +33,19 @@ Partial Public Class frmAmf
         clc = txtInput15.Text
         ohc = txtInput16.Text
         hoc = txtInput17.Text
+        Catch ex As InvalidCastException
+            strMsg = "Некорректные данные в полях ввода!"
+            MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
         ' Both iron fields are included, so FeO and Fe2O3 each count toward the analysis total.
         totalc = sic + tic + alc + crc + vc + fec + feic + mnc + mgc + cac + nac + kc + bac + fc + clc + ohc + hoc
         txtSum.Text = Format(totalc, "0.00")
-        ' The Else branch does nothing, so once enabled, a later zero total leaves the button
-        ' enabled.
+        ' A later zero total disables the button again.
         If totalc > 0 Then
             btnCalc.Enabled = True
         Else
-
+            btnCalc.Enabled = False
         End If
 
         UpdateCurrentRecord()

@@ -371,12 +371,18 @@ Public Class frmFs
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         ' Each text is converted to Single implicitly under the current culture. An empty box or
-        ' non-numeric text raises InvalidCastException here, before anything is saved. Whether a
+        ' non-numeric text shows a warning here, before anything is saved. Whether a
         ' comma is read as the decimal separator depends on that culture.
+        Try
         sic = txtInput1.Text : tic = txtInput2.Text : alc = txtInput3.Text
         feic = txtInput4.Text : fec = txtInput5.Text : mnc = txtInput6.Text
         mgc = txtInput7.Text : cac = txtInput8.Text : bac = txtInput9.Text
         src = txtInput10.Text : nac = txtInput11.Text : kc = txtInput12.Text
+        Catch ex As InvalidCastException
+            strMsg = "Некорректные данные в полях ввода!"
+            MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
         totalc = sic + tic + alc + feic + fec + mnc + mgc + cac + bac + src + nac + kc
         txtSum.Text = Format(totalc, "0.00")
 
@@ -384,6 +390,7 @@ Public Class frmFs
         If totalc > 0 Then
             btnCalc.Enabled = True
         Else
+            btnCalc.Enabled = False
         End If
         Call UpdateCurrentRecord()
         frmMain.tslblInfo.Text = "Подтверждение ввода данных"

@@ -371,6 +371,7 @@ Partial Public Class frmGarnet
             If totalc > 50 Then
                 .btnCalc.Enabled = True
             Else
+                .btnCalc.Enabled = False
                 strMsg = "Недостаточно данных для расчета!"
                 MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If

@@ -344,6 +344,7 @@ Partial Public Class frmMic
     ''' Calculation is enabled only for a total above zero, but the record is saved in every case.
     ''' </summary>
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        Try
         sic = txtInput1.Text
         tic = txtInput2.Text
         alc = txtInput3.Text
@@ -361,10 +362,17 @@ Partial Public Class frmMic
         clc = txtInput15.Text
         ohc = txtInput16.Text
         hoc = txtInput17.Text
+        Catch ex As InvalidCastException
+            strMsg = "Некорректные данные в полях ввода!"
+            MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
         totalc = sic + tic + alc + crc + vc + fec + feic + mnc + mgc + cac + nac + kc + bac + fc + clc + ohc + hoc
         txtSum.Text = Format(totalc, "0.00")
         If totalc > 0 Then
             btnCalc.Enabled = True
+        Else
+            btnCalc.Enabled = False
         End If
         UpdateCurrentRecord()
         frmMain.tslblInfo.Text = "Подтверждение ввода данных"

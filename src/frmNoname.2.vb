@@ -345,6 +345,7 @@ Partial Public Class frmNoname
 
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 
+        Try
         sic = CSng(txtInput1.Text)   'содержания окислов
         tic = CSng(txtInput2.Text)
         alc = CSng(txtInput3.Text)
@@ -357,13 +358,18 @@ Partial Public Class frmNoname
         nac = CSng(txtInput10.Text)
         kc = CSng(txtInput11.Text)
         ohc = CSng(txtInput12.Text)
+        Catch ex As InvalidCastException
+            strMsg = "Некорректные данные в полях ввода!"
+            MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
 
         totalc = sic + tic + alc + crc + feic + fec + mnc + mgc + cac + nac + kc + ohc
 
         txtSum.Text = Format(CSng(totalc), "0.00")
 
         ' Calc is enabled only when the sum is positive, which keeps denom in btnCalc_Click above
-        ' zero. Every field must parse, because CSng throws on empty or non-numeric text.
+        ' zero. Every field must parse: empty or non-numeric text shows a warning above.
         If totalc > 0 Then
             btnCalc.Enabled = True
         Else

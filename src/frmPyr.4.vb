@@ -395,6 +395,7 @@ Partial Public Class frmPyr
         Close()
     End Sub
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        Try
         sic = txtInput1.Text
         tic = txtInput2.Text
         alc = txtInput3.Text
@@ -406,14 +407,21 @@ Partial Public Class frmPyr
         cac = txtInput9.Text
         nac = txtInput10.Text
         kc = txtInput11.Text
+        Catch ex As InvalidCastException
+            strMsg = "Некорректные данные в полях ввода!"
+            MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
         ' The total is the sum of the 11 input fields. For example, inputs summing 99.876 show as
         ' "99.88".
         totalc = sic + tic + alc + crc + feic + fec + mnc + mgc + cac + nac + kc
         txtSum.Text = Format(totalc, "0.00")
         ' btnCalc is enabled only here and only for a positive total. An all-empty or zero
-        ' analysis leaves it disabled.
+        ' analysis disables it.
         If totalc > 0 Then
             btnCalc.Enabled = True
+        Else
+            btnCalc.Enabled = False
         End If
         ' The record is saved after the total, so InpValue12 stores the formatted sum.
         UpdateCurrentRecord()

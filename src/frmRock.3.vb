@@ -234,6 +234,7 @@ Partial Public Class frmRock
     ''' boxes, so edits made after OK are ignored until OK is pressed again.
     ''' </summary>
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
+        Try
         sic = txtInput1.Text
         tic = txtInput2.Text
         alc = txtInput3.Text
@@ -267,6 +268,11 @@ Partial Public Class frmRock
         zrc = zrc / 7403
         ' ost counts toward the total but gets no molar amount in btnCalc_Click.
         ost = txtInput24.Text
+        Catch ex As InvalidCastException
+            strMsg = "Некорректные данные в полях ввода!"
+            MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End Try
         totalc = sic + tic + alc + fec + feic + mnc + mgc + cac + nac + kc +
                             pc + coc + ost + ohc + hoc + soc + sc + fc + clc + src + bac + nic + crc + _
                             zrc
