@@ -33,7 +33,8 @@ Public Class frmGrtHblTerm
 
     Private Sub CurrentRecordGrt()
         ' A move past either end leaves the cursor on BOF or EOF, and this snaps it back onto the
-        ' first or last record. Field reads below assume at least one record.
+        ' first or last record. An empty table has no record to read.
+        If rsGarn.BOF And rsGarn.EOF Then Exit Sub
         If rsGarn.BOF Then rsGarn.MoveFirst()
         If rsGarn.EOF Then rsGarn.MoveLast()
         ' RecordCount is meaningful because the recordset is opened with a static cursor.
@@ -68,6 +69,7 @@ Public Class frmGrtHblTerm
     End Sub
 
     Private Sub CurrentRecordHbl()
+        If rsAmf.BOF And rsAmf.EOF Then Exit Sub
         If rsAmf.BOF Then rsAmf.MoveFirst()
         If rsAmf.EOF Then rsAmf.MoveLast()
         nHbl = rsAmf.RecordCount()
@@ -174,7 +176,10 @@ Public Class frmGrtHblTerm
         FeHbl = CSng(txtFeHbl.Text)   'Fe
         MgHbl = CSng(txtMgHbl.Text)    'Mg
 
-        pres = CSng(txtP.Text)     'давление
+        If Not Single.TryParse(txtP.Text, pres) Then     'давление
+            lblMist.Text = "Введите давление P"
+            Exit Sub
+        End If
         ' ------------- Гранат
         Yp_grt = (feGrt + fei) / MgGrt
         Yp_hbl = (FeHbl + feiHbl) / MgHbl

@@ -28,7 +28,8 @@ Public Class frmPxnHblTerm
 
     Private Sub CurrentRecordPyr()
         ' Prev and Next may step onto BOF or EOF. These checks pull the cursor back, so paging
-        ' stops at the first and last record. They assume the recordset has at least one row.
+        ' stops at the first and last record. An empty table has no row to show.
+        If rsPyr.BOF And rsPyr.EOF Then Exit Sub
         If rsPyr.BOF Then
             rsPyr.MoveFirst()
         End If
@@ -55,6 +56,7 @@ Public Class frmPxnHblTerm
     End Sub
 
     Private Sub CurrentRecordHbl()
+        If rsAmf.BOF And rsAmf.EOF Then Exit Sub
         If rsAmf.BOF Then
             rsAmf.MoveFirst()
         End If
