@@ -906,6 +906,10 @@ Public Class frmFs
         ' Only one page is ever produced.
         e.HasMorePages = False
 
+        h_pat.Dispose()
+        h_scr.Dispose()
+        h_size.Dispose()
+        h_ser.Dispose()
     End Sub
 
     Private Sub btnPrint_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
@@ -921,6 +925,7 @@ Public Class frmFs
         AddHandler PrintCard.PrintPage, AddressOf PrintCardPage
         PPrtDlg.Document = PrintCard
         PPrtDlg.ShowDialog()
+        PPrtDlg.Dispose()
     End Sub
 
     Private Sub btnSetPrint_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetPrint.Click

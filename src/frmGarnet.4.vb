@@ -874,6 +874,7 @@ End Sub
         PrintPreview.Document = PrintCard
 
         PrintPreview.ShowDialog()
+        PrintPreview.Dispose()
     End Sub
 
  
