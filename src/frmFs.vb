@@ -369,6 +369,10 @@ Public Class frmFs
         Me.Close()
     End Sub
 
+    Private Sub frmFs_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsFs IsNot Nothing AndAlso rsFs.State <> ObjectStateEnum.adStateClosed Then rsFs.Close()
+    End Sub
+
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         ' Each text is converted to Single implicitly under the current culture. An empty box or
         ' non-numeric text shows a warning here, before anything is saved. Whether a

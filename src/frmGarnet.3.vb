@@ -341,6 +341,10 @@ Partial Public Class frmGarnet
         Me.Close()
     End Sub
 
+    Private Sub frmGarnet_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsGarn IsNot Nothing AndAlso rsGarn.State <> ObjectStateEnum.adStateClosed Then rsGarn.Close()
+    End Sub
+
     ''' <summary>
     ''' CSng is applied to every input box, so an empty or non-numeric box shows a warning and
     ''' stops the handler before anything is summed or saved.

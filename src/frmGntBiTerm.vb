@@ -240,6 +240,11 @@ Public Class frmGntBiTerm
 
     End Sub
 
+    Private Sub frmGntBiTerm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsGarn IsNot Nothing AndAlso rsGarn.State <> ObjectStateEnum.adStateClosed Then rsGarn.Close()
+        If rsMic IsNot Nothing AndAlso rsMic.State <> ObjectStateEnum.adStateClosed Then rsMic.Close()
+    End Sub
+
     ' reference information
     Private Sub btnInfo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo1.Click
         dispInfo = "Perchuk L.L. Derivation of termodynamically consistent system of geothermometers and geobabarometers for metamorphic and magmatic rocks. In: Progress in metamorphic and magmatic petrology. Ed. L.L. Perchuk. Cambridge University Press. 1990. P. 93-112."

@@ -127,6 +127,10 @@ Public Class frmHblBar
         rsAmf.Close()
         Me.Close()
     End Sub
+
+    Private Sub frmHblBar_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsAmf IsNot Nothing AndAlso rsAmf.State <> ADODB.ObjectStateEnum.adStateClosed Then rsAmf.Close()
+    End Sub
     '****************************************************************************************
     Private Sub btnInfo1_Click(ByVal sender As System.Object, _
                     ByVal e As System.EventArgs) Handles btnInfo1.Click

@@ -339,6 +339,10 @@ Partial Public Class frmMic
         Me.Close()
     End Sub
 
+    Private Sub frmMic_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsMic IsNot Nothing AndAlso rsMic.State <> ObjectStateEnum.adStateClosed Then rsMic.Close()
+    End Sub
+
     ''' <summary>
     ''' All seventeen inputs, txtInput17 included, go into the total shown with two decimals.
     ''' Calculation is enabled only for a total above zero, but the record is saved in every case.

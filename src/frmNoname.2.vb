@@ -508,4 +508,8 @@ Partial Public Class frmNoname
         Me.Close()
 
     End Sub
+
+    Private Sub frmNoname_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsNon IsNot Nothing AndAlso rsNon.State <> ObjectStateEnum.adStateClosed Then rsNon.Close()
+    End Sub
 End Class

@@ -159,6 +159,11 @@ Public Class frmPxnHblTerm
         Me.Close()
     End Sub
 
+    Private Sub frmPxnHblTerm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsPyr IsNot Nothing AndAlso rsPyr.State <> ObjectStateEnum.adStateClosed Then rsPyr.Close()
+        If rsAmf IsNot Nothing AndAlso rsAmf.State <> ObjectStateEnum.adStateClosed Then rsAmf.Close()
+    End Sub
+
     Private Sub btnInfo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo1.Click
         dispInfo = "Plyusnina L.P. Experimental study on metabasite equilibria, geothermometry. " & _
             "In: Experiment in the solution of topical problems in geology. M.: Nauka, 1986. P. 174-183. " & _

@@ -394,6 +394,10 @@ Partial Public Class frmPyr
         rsPyr.Close()
         Close()
     End Sub
+
+    Private Sub frmPyr_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsPyr IsNot Nothing AndAlso rsPyr.State <> ObjectStateEnum.adStateClosed Then rsPyr.Close()
+    End Sub
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
         Try
         sic = txtInput1.Text

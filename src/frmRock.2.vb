@@ -234,5 +234,9 @@ Partial Public Class frmRock
         Me.Close()
     End Sub
 
+    Private Sub frmRock_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If rsRock IsNot Nothing AndAlso rsRock.State <> ObjectStateEnum.adStateClosed Then rsRock.Close()
+    End Sub
+
 
 End Class
