@@ -491,6 +491,7 @@ Public Class frmImp
         rsImp.CursorType = ADODB.CursorTypeEnum.adOpenStatic
         rsImp.LockType = ADODB.LockTypeEnum.adLockOptimistic
         rsImp.Open(sqlImp, DbGuide.strConnect)
+        Try
 
         rsImp.AddNew()
         rsImp.Fields("SampType").Value = 2
@@ -562,7 +563,13 @@ Public Class frmImp
         DbGuide.strMsg = "Анализ импортирован как анализ амфибола"
         MsgBox(DbGuide.strMsg)
         frmMain.tslblInfo.Text = DbGuide.strMsg
-        rsImp.Close()
+        Catch ex As Exception
+            DbGuide.strMsg = "Ошибка импорта анализа"
+            MessageBox.Show(DbGuide.strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If rsImp.EditMode <> ADODB.EditModeEnum.adEditNone Then rsImp.CancelUpdate()
+            rsImp.Close()
+        End Try
     End Sub
     Private Sub btnPyr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPyr.Click
         sqlImp = "Select * from Composition where SampType=" & 3 & " and SampNo=" & DbGuide.curSamp
@@ -570,6 +577,7 @@ Public Class frmImp
         rsImp.CursorType = ADODB.CursorTypeEnum.adOpenStatic
         rsImp.LockType = ADODB.LockTypeEnum.adLockOptimistic
         rsImp.Open(sqlImp, DbGuide.strConnect)
+        Try
 
         rsImp.AddNew()
         rsImp.Fields("SampType").Value = 3
@@ -636,7 +644,13 @@ Public Class frmImp
         DbGuide.strMsg = "Анализ импортирован как анализ пироксена"
         MsgBox(DbGuide.strMsg)
         frmMain.tslblInfo.Text = DbGuide.strMsg
-        rsImp.Close()
+        Catch ex As Exception
+            DbGuide.strMsg = "Ошибка импорта анализа"
+            MessageBox.Show(DbGuide.strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If rsImp.EditMode <> ADODB.EditModeEnum.adEditNone Then rsImp.CancelUpdate()
+            rsImp.Close()
+        End Try
     End Sub
 
     Private Sub btnFs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFs.Click
@@ -645,6 +659,7 @@ Public Class frmImp
         rsImp.CursorType = ADODB.CursorTypeEnum.adOpenStatic
         rsImp.LockType = ADODB.LockTypeEnum.adLockOptimistic
         rsImp.Open(sqlImp, DbGuide.strConnect)
+        Try
 
         rsImp.AddNew()
         rsImp.Fields("SampType").Value = 4
@@ -689,7 +704,13 @@ Public Class frmImp
         DbGuide.strMsg = "Анализ импортирован как анализ полевого шпата"
         MsgBox(DbGuide.strMsg)
         frmMain.tslblInfo.Text = DbGuide.strMsg
-        rsImp.Close()
+        Catch ex As Exception
+            DbGuide.strMsg = "Ошибка импорта анализа"
+            MessageBox.Show(DbGuide.strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If rsImp.EditMode <> ADODB.EditModeEnum.adEditNone Then rsImp.CancelUpdate()
+            rsImp.Close()
+        End Try
     End Sub
 
     Private Sub btnMic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMic.Click
@@ -698,6 +719,7 @@ Public Class frmImp
         rsImp.CursorType = ADODB.CursorTypeEnum.adOpenStatic
         rsImp.LockType = ADODB.LockTypeEnum.adLockOptimistic
         rsImp.Open(sqlImp, DbGuide.strConnect)
+        Try
 
         rsImp.AddNew()
         rsImp.Fields("SampType").Value = 5
@@ -756,7 +778,13 @@ Public Class frmImp
         DbGuide.strMsg = "Анализ импортирован как анализ слюды"
         MsgBox(DbGuide.strMsg)
         frmMain.tslblInfo.Text = DbGuide.strMsg
-        rsImp.Close()
+        Catch ex As Exception
+            DbGuide.strMsg = "Ошибка импорта анализа"
+            MessageBox.Show(DbGuide.strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If rsImp.EditMode <> ADODB.EditModeEnum.adEditNone Then rsImp.CancelUpdate()
+            rsImp.Close()
+        End Try
     End Sub
     Private Sub btnNoname_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNoname.Click
         sqlImp = "Select * from Composition where SampType=" & 7 & " and SampNo=" & DbGuide.curSamp
@@ -764,6 +792,7 @@ Public Class frmImp
         rsImp.CursorType = ADODB.CursorTypeEnum.adOpenStatic
         rsImp.LockType = ADODB.LockTypeEnum.adLockOptimistic
         rsImp.Open(sqlImp, DbGuide.strConnect)
+        Try
 
         rsImp.AddNew()
         rsImp.Fields("SampType").Value = 7
@@ -808,7 +837,13 @@ Public Class frmImp
         DbGuide.strMsg = "Анализ импортирован как анализ произвольного минерала"
         MsgBox(DbGuide.strMsg)
         frmMain.tslblInfo.Text = DbGuide.strMsg
-        rsImp.Close()
+        Catch ex As Exception
+            DbGuide.strMsg = "Ошибка импорта анализа"
+            MessageBox.Show(DbGuide.strMsg, "PetroExplorer", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If rsImp.EditMode <> ADODB.EditModeEnum.adEditNone Then rsImp.CancelUpdate()
+            rsImp.Close()
+        End Try
     End Sub
     Private Sub CalcSum()
         Dim s As Single
