@@ -271,9 +271,12 @@ Partial Public Class frmAmf
         sqlSamp = "Select * from Samples where Cod="
         sqlSamp &= sNo
         rsTemp.Open(sqlSamp, strConnect, -1, -1)
+        Try
         txtSampNo.Text = rsTemp("SampNo").Value
         txtDescr1.Text = rsTemp("Descr1").Value
-        rsTemp.Close()
+        Finally
+            rsTemp.Close()
+        End Try
         txtAnlNo.Text = rsAmf("AnlNo").Value
         txtDescr2.Text = rsAmf("Descr2").Value
         ' Slct is read as a Boolean for the checkbox.

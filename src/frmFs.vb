@@ -205,9 +205,12 @@ Public Class frmFs
         sqlSamp = "Select * from Samples where Cod="
         sqlSamp = sqlSamp & CStr(sNo)
         rsSamp.Open(sqlSamp, DbGuide.strConnect)
+        Try
         txtSampNo.Text = rsSamp.Fields("SampNo").Value
         txtDescr1.Text = rsSamp.Fields("Descr1").Value
-        rsSamp.Close()
+        Finally
+            rsSamp.Close()
+        End Try
 
         ' These assignments need non-Null field values, because a Null value cannot be converted
         ' to String.

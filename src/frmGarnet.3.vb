@@ -90,10 +90,13 @@ Partial Public Class frmGarnet
             sqlSamp = "Select SampNo,Descr1 from Samples where Cod="
             sqlSamp = sqlSamp & sNo
             rsSamp.Open(sqlSamp, strConnect)
+            Try
 
             .txtSampNo.Text = rsSamp.Fields("SampNo").Value
             .txtDescr1.Text = rsSamp.Fields("Descr1").Value
-            rsSamp.Close()
+            Finally
+                rsSamp.Close()
+            End Try
 
             ' Each field here must match the one UpdateCurrentRecord writes back. For example,
             ' Minal5 goes to txtGross and Minal6 to txtUvar. Change both lists together.

@@ -69,8 +69,11 @@ Public Class frmGntBiTerm
         sqlSampGrt = "Select * from Samples where Cod="
         sqlSampGrt = sqlSampGrt & sNoGrt
         rsSampGrt.Open(sqlSampGrt, strConnect)
+        Try
         txtSampNoGrt.Text = rsSampGrt.Fields.Item("SampNo").Value
-        rsSampGrt.Close()
+        Finally
+            rsSampGrt.Close()
+        End Try
 
         ' view Grt records
         txtAnlNoGrt.Text = rsGarn.Fields.Item("AnlNo").Value
@@ -99,8 +102,11 @@ Public Class frmGntBiTerm
         sqlSampMic = "Select * from Samples where Cod="
         sqlSampMic = sqlSampMic & sNoMic
         rsSampMic.Open(sqlSampMic, strConnect)
+        Try
         txtSampNoBi.Text = rsSampMic.Fields.Item("SampNo").Value
-        rsSampMic.Close()
+        Finally
+            rsSampMic.Close()
+        End Try
 
         ' view Bi records
         txtAnlNoBi.Text = rsMic.Fields.Item("AnlNo").Value

@@ -52,10 +52,13 @@ Public Class frmGrtHblTerm
         sqlSampGrt = "Select * from Samples where Cod="
         sqlSampGrt &= CStr(sNoGrt)
         rsSamp.Open(sqlSampGrt, DbGuide.strConnect)
+        Try
 
         txtSampNoGrt.Text = rsSamp.Fields("SampNo").Value
 
-        rsSamp.Close()
+        Finally
+            rsSamp.Close()
+        End Try
 
         txtAnlNoGrt.Text = rsGarn.Fields("AnlNo").Value
 
@@ -84,10 +87,13 @@ Public Class frmGrtHblTerm
         sqlSampHbl = "Select * from Samples where Cod="
         sqlSampHbl &= CStr(sNoHbl)
         rsSamp.Open(sqlSampHbl, DbGuide.strConnect)
+        Try
 
         txtSampNoHbl.Text = rsSamp.Fields("SampNo").Value
 
-        rsSamp.Close()
+        Finally
+            rsSamp.Close()
+        End Try
 
         txtAnlNoHbl.Text = rsAmf.Fields("AnlNo").Value
 

@@ -78,10 +78,13 @@ Public Class frmGrtPxnTerm
       sqlSampGrt = "Select * from Samples where Cod="
       sqlSampGrt = sqlSampGrt & sNoGrt
       rsSampGrt.Open(sqlSampGrt, DbGuide.strConnect)
+      Try
 
       txtSampNoGrt.Text = rsSampGrt.Fields("SampNo").Value
 
-      rsSampGrt.Close()
+      Finally
+         rsSampGrt.Close()
+      End Try
 
       txtAnlNoGrt.Text = rsGarn.Fields("AnlNo").Value
       txtFeGrt.Text = rsGarn.Fields("CValue6").Value
@@ -119,10 +122,13 @@ Public Class frmGrtPxnTerm
       sqlSampPyr = "Select * from Samples where Cod="
       sqlSampPyr = sqlSampPyr & sNoPyr
       rsSampPyr.Open(sqlSampPyr, DbGuide.strConnect)
+      Try
 
       txtSampNoCpx.Text = rsSampPyr.Fields("SampNo").Value
 
-      rsSampPyr.Close()
+      Finally
+         rsSampPyr.Close()
+      End Try
 
       txtAnlNoCpx.Text = rsPyr.Fields("AnlNo").Value
       ' For Cpx (as frmPyr stores it), CValue5 is Fe3, CValue6 is Fe and CValue8 is Mg.

@@ -54,8 +54,11 @@ Public Class frmHblPlTerm
         sqlSampHbl = "Select * from Samples where Cod="
         sqlSampHbl = sqlSampHbl & sNoHbl
         rsSampHbl.Open(sqlSampHbl, strConnect)
+        Try
         txtSampNoHbl.Text = rsSampHbl.Fields("SampNo").Value
-        rsSampHbl.Close()
+        Finally
+            rsSampHbl.Close()
+        End Try
 
         txtAnlNoHbl.Text = rsAmf.Fields("AnlNo").Value
         txtSiHbl.Text = rsAmf.Fields("CValue1").Value
@@ -89,8 +92,11 @@ Public Class frmHblPlTerm
         sqlSampFs = "Select * from Samples where Cod="
         sqlSampFs = sqlSampFs & sNoFs
         rsSampFs.Open(sqlSampFs, strConnect)
+        Try
         txtSampNoPl.Text = rsSampFs.Fields("SampNo").Value
-        rsSampFs.Close()
+        Finally
+            rsSampFs.Close()
+        End Try
 
         txtAnlNoPl.Text = rsFs.Fields("AnlNo").Value
         txtCaPl.Text = rsFs.Fields("CValue8").Value

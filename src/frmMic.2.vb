@@ -93,9 +93,12 @@ Partial Public Class frmMic
         sqlSamp = "Select * from Samples where Cod="
         sqlSamp &= sNo
         rstSamp.Open(sqlSamp, strConnect)
+        Try
         txtSampNo.Text = rstSamp.Fields("SampNo").Value
         txtDescr1.Text = rstSamp.Fields("Descr1").Value
-        rstSamp.Close()
+        Finally
+            rstSamp.Close()
+        End Try
         txtAnlNo.Text = rsMic.Fields("AnlNo").Value
         txtDescr2.Text = rsMic.Fields("Descr2").Value
         cbxSelect.Checked = rsMic.Fields("Slct").Value

@@ -180,10 +180,13 @@ Partial Public Class frmNoname
         sqlSamp = "Select * from Samples where Cod="
         sqlSamp = sqlSamp & CStr(sNo)
         rs2.Open(sqlSamp, strConnect)
+        Try
         'рабочий режим
         txtSampNo.Text = CStr(rs2.Fields("SampNo").Value)
         txtDescr1.Text = CStr(rs2.Fields("Descr1").Value)
-        rs2.Close()
+        Finally
+            rs2.Close()
+        End Try
 
         txtAnlNo.Text = CStr(rsNon.Fields("AnlNo").Value)
         txtDescr2.Text = CStr(rsNon.Fields("Descr2").Value)

@@ -47,8 +47,11 @@ Public Class frmPxnHblTerm
         sqlSampPyr = "Select * from Samples where Cod="
         sqlSampPyr &= sNoPyr
         rsS.Open(sqlSampPyr, strConnect)
+        Try
         txtSampNoCpx.Text = (rsS.Fields("SampNo").Value)
-        rsS.Close()
+        Finally
+            rsS.Close()
+        End Try
         txtAnlNoCpx.Text = rsPyr.Fields("AnlNo").Value
         txtFeiCpx.Text = rsPyr.Fields("CValue5").Value
         txtFeCpx.Text = rsPyr.Fields("CValue6").Value
@@ -72,8 +75,11 @@ Public Class frmPxnHblTerm
         sqlSampHbl = "Select * from Samples where Cod="
         sqlSampHbl &= sNoHbl
         rsS.Open(sqlSampHbl, strConnect)
+        Try
         txtSampNoHbl.Text = (rsS.Fields("SampNo").Value)
-        rsS.Close()
+        Finally
+            rsS.Close()
+        End Try
         txtAnlNoHbl.Text = rsAmf.Fields("AnlNo").Value
         txtFeiHbl.Text = rsAmf.Fields("CValue6").Value
         txtFeHbl.Text = rsAmf.Fields("CValue7").Value

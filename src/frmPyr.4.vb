@@ -118,9 +118,12 @@ Partial Public Class frmPyr
             sqlSamp = "Select * from Samples where Cod="
             sqlSamp = sqlSamp & sNo
             .Open(sqlSamp, strConnect)
+            Try
             txtSampNo.Text = .Fields("SampNo").Value
             txtDescr1.Text = .Fields("Descr1").Value
-            .Close()
+            Finally
+                .Close()
+            End Try
         End With
 
         '''''''''' Обновляем интерфейс по текущей записи '''''''''

@@ -45,9 +45,12 @@ Partial Public Class frmRock
         sqlSamp = "Select * from Samples where Cod="
         sqlSamp = sqlSamp & sNo
         rsSamples.Open(sqlSamp, DbGuide.strConnect)
+        Try
         txtSampNo.Text = rsSamples.Fields("SampNo").Value
         txtDescr1.Text = rsSamples.Fields("Descr1").Value
-        rsSamples.Close()
+        Finally
+            rsSamples.Close()
+        End Try
 
         txtAnlNo.Text = rsRock.Fields("AnlNo").Value
         txtDescr2.Text = rsRock.Fields("Descr2").Value
