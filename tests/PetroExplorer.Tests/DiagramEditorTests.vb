@@ -144,4 +144,8 @@ Public Class DiagramEditorTests
                  CloseAll()
              End Sub)
     End Sub
+    <Fact>
+    Public Sub FormulaIsWorkedOutLeftToRightWithTimesAndDivideFirst()
+        Assert.Equal(4.0, DgrmEdit.Interpritate("8/2*2-5+1"))
+    End Sub
 End Class

@@ -61,14 +61,19 @@ Public Class GarnetTests
     End Sub
 
     <Fact>
-    Public Sub OkWithFiftyOrLessRefusesCalc()
+    Public Sub OkWithFiftyOrLessOrAnEmptyBoxRefusesCalc()
         OnUi(Sub()
-                 Dim f As frmGarnet = TypedGarnet("40 0 10 0 0 0 0 0 0 0 0")
+                 Dim f As frmGarnet = TypedGarnet(Analysis)
+                 f.btnOk.PerformClick()
+                 CalcForms.Fill(f, "40 0 10 0 0 0 0 0 0 0 0")
                  Using d As New Dialogs(DialogResult.OK)
                      f.btnOk.PerformClick()
                      Assert.Equal("50,00", f.txtSum.Text)
                      Assert.False(f.btnCalc.Enabled)
                      Assert.Contains("PetroExplorer: Недостаточно данных для расчета!", d.Seen)
+                     f.txtInput6.Text = ""
+                     f.btnOk.PerformClick()
+                     Assert.Contains("PetroExplorer: Некорректные данные в полях ввода!", d.Seen)
                  End Using
                  CloseAll()
              End Sub)

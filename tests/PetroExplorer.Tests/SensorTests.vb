@@ -155,4 +155,14 @@ Public Class SensorTests
                  CloseAll()
              End Sub)
     End Sub
+    <Fact>
+    Public Sub EachOpensOnADatabaseWithoutAnalyses()
+        OnUi(Sub()
+                 Dim main As frmMain = OpenMain(NewDbFile())
+                 main.mnuGrtHblTerm.PerformClick() : main.mnuGrtCpxTerm.PerformClick() : main.mnuGrtBiTerm.PerformClick()
+                 main.mnuHblPxnTerm.PerformClick() : main.mnuHblPlTerm.PerformClick() : main.tsHblBar.PerformClick()
+                 Assert.Equal(6, main.MdiChildren.Length - main.MdiChildren.OfType(Of frmBrouser)().Count())
+                 CloseAll()
+             End Sub)
+    End Sub
 End Class
