@@ -194,7 +194,6 @@ Partial Public Class frmAmf
     Private Sub txtInp_KeyPress(sender As System.Object, e As System.Windows.Forms.KeyPressEventArgs)
 
         Dim txt As TextBox
-        Dim c As Char
 
         txt = sender
 
@@ -208,8 +207,7 @@ Partial Public Class frmAmf
         Select Case e.KeyChar
             Case "."
                 e.Handled = True
-                c = ","
-                txt.SelectedText = c
+                txt.SelectedText = ","
         End Select
 
     End Sub

@@ -148,8 +148,7 @@ Public Class frmFs
         ' even though the period key was marked as non-numeric.
         If (e.KeyChar = ".") Then
             e.Handled = True
-            Dim Teg As String = ","
-            currentTextBox.SelectedText = Teg
+            currentTextBox.SelectedText = ","
         End If
     End Sub
 

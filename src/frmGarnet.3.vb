@@ -255,14 +255,12 @@ Partial Public Class frmGarnet
 
     Private Sub txtInp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim txtInp As TextBox = CType(sender, TextBox)
-        Dim tsPoint As String
         If nonNumberEntered = True Then e.Handled = True
         ' A typed period is replaced by a comma put in at the caret.
         ' Entered decimals therefore always carry a comma.
         If e.KeyChar = "." Then
             e.Handled = True
-            tsPoint = ","
-            txtInp.SelectedText = tsPoint
+            txtInp.SelectedText = ","
         End If
     End Sub
 

@@ -140,7 +140,6 @@ Public Class frmGntBiTerm
     Private Sub txtP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
 
         Dim tBox As TextBox = sender
-        Dim value As String
 
         If nonNumberEntered = True Then
             e.Handled = True
@@ -149,8 +148,7 @@ Public Class frmGntBiTerm
         ' replace decimal sign '.' to ','
         If e.KeyChar = "." Then
             e.Handled = True
-            value = ","
-            tBox.SelectedText = value
+            tBox.SelectedText = ","
         End If
 
     End Sub

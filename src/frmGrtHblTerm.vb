@@ -130,8 +130,7 @@ Public Class frmGrtHblTerm
         ' A typed point is swapped for a comma, put in at the caret.
         If e.KeyChar = "." Then
             e.Handled = True
-            Dim txt2 As String = ","
-            txt.SelectedText = txt2
+            txt.SelectedText = ","
         End If
     End Sub
     Private Sub btnPrevGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevGrt.Click

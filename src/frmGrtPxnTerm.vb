@@ -164,7 +164,6 @@ Public Class frmGrtPxnTerm
    End Sub
    Private Sub txtP_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
       Dim txt As TextBox = CType(sender, TextBox)
-      Dim s As String
 
       ' If nonNumberEntered = True, don't display the input.
       If nonNumberEntered = True Then
@@ -175,8 +174,7 @@ Public Class frmGrtPxnTerm
          e.Handled = True
          ' A typed period is swallowed and a comma is put in at the caret. This
          ' happens even for the main-keyboard period, which KeyDown already rejected.
-         s = ","
-         txt.SelectedText = s
+         txt.SelectedText = ","
       End If
    End Sub
 

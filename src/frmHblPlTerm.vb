@@ -119,7 +119,6 @@ Public Class frmHblPlTerm
     End Sub
     Private Sub txtP_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim txtBox As TextBox = CType(sender, TextBox)
-        Dim Separator As String
 
 
         If nonNumberEntered = True Then
@@ -130,8 +129,7 @@ Public Class frmHblPlTerm
         ' still ends up as a comma. CSng then reads the pressure with a comma decimal separator.
         If e.KeyChar = Chr(46) Then
             e.Handled = True
-            Separator = Chr(44)
-            txtBox.SelectedText = Separator
+            txtBox.SelectedText = ","
             Exit Sub
         End If
 

@@ -145,7 +145,6 @@ Public Class frmImp
     End Sub
     Private Sub txtInp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim tb As TextBox = CType(sender, TextBox)
-        Dim rs As String
 
         If Me.nonNumberEntered = True Then
             e.Handled = True
@@ -154,8 +153,7 @@ Public Class frmImp
         ' A typed "." becomes ",", put in at the caret in place of any selected text.
         If CStr(e.KeyChar) = "." Then
             e.Handled = True
-            rs = ","
-            tb.SelectedText = rs
+            tb.SelectedText = ","
         End If
     End Sub
 

@@ -192,7 +192,6 @@ Partial Public Class frmMic
     End Sub
     Private Sub txtInp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim txtBox As TextBox = sender
-        Dim mOut As String
         If nonNumberEntered = True Then
             ' Stop the character from being entered into the control.
             e.Handled = True
@@ -202,8 +201,7 @@ Partial Public Class frmMic
         ' comma is put in at the caret.
         If e.KeyChar = "." Then
             e.Handled = True
-            mOut = ","
-            txtBox.SelectedText = mOut
+            txtBox.SelectedText = ","
         End If
     End Sub
 

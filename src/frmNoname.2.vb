@@ -109,7 +109,6 @@ Partial Public Class frmNoname
     Private Sub txtInp_KeyPress(ByVal sender As Object,
     ByVal e As System.Windows.Forms.KeyPressEventArgs)
         Dim txtDig As TextBox
-        Dim dig As String
         txtDig = DirectCast(sender, TextBox)
 
         If nonNumberEntered Then
@@ -120,8 +119,7 @@ Partial Public Class frmNoname
         ' so every value uses the comma separator that the comma key also gives.
         If CStr(e.KeyChar) = "." Then  'num
             e.Handled = True
-            dig = ","
-            txtDig.SelectedText = dig
+            txtDig.SelectedText = ","
             Exit Sub
         End If
 

@@ -313,8 +313,7 @@ Partial Public Class frmPyr
         ' caret.
         If e.KeyChar = "." Then
             e.Handled = True
-            Dim txValue As String = ","
-            txt.SelectedText = txValue
+            txt.SelectedText = ","
         End If
 
     End Sub

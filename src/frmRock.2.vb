@@ -127,7 +127,6 @@ Partial Public Class frmRock
     Private Sub txtInp_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
         ' Handle keystrokes on the TextBox control.
         Dim txtBox As TextBox = sender
-        Dim if_Point As String
 
         If nonNumberEntered = True Then
             ' Stop the character from being entered into the control.
@@ -137,8 +136,7 @@ Partial Public Class frmRock
         ' reaches the field. It is put at the caret, replacing any selected text.
         If e.KeyChar = "." Then
             e.Handled = True
-            if_Point = ","
-            txtBox.SelectedText = if_Point
+            txtBox.SelectedText = ","
         End If
     End Sub
     '-------------------------------------------------------------------------------
