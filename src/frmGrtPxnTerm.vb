@@ -309,10 +309,10 @@ Public Class frmGrtPxnTerm
    End Sub
 
    Private Sub frmGrtPxnTerm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-      If rsGarn IsNot Nothing AndAlso (rsGarn.State And CInt(ObjectStateEnum.adStateOpen)) <> 0 Then
+      If rsGarn IsNot Nothing AndAlso (rsGarn.State And ObjectStateEnum.adStateOpen) <> 0 Then
          rsGarn.Close()
       End If
-      If rsPyr IsNot Nothing AndAlso (rsPyr.State And CInt(ObjectStateEnum.adStateOpen)) <> 0 Then
+      If rsPyr IsNot Nothing AndAlso (rsPyr.State And ObjectStateEnum.adStateOpen) <> 0 Then
          rsPyr.Close()
       End If
    End Sub
