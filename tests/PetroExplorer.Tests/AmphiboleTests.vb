@@ -1,7 +1,7 @@
 Imports PetroExplorer
 
 ''' <summary>
-''' Amphibole form. Expected values were worked out in python3 from the formulas in frmAmf.3.vb
+''' Amphibole form. Expected values were worked out in python3 from the formulas in frmAmf.Calc.vb
 ''' (23 oxygens, T-C-B-A allocation, normalised a second time; Cl by 35,45).
 ''' </summary>
 Public Class AmphiboleTests

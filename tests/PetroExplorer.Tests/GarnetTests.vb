@@ -2,7 +2,7 @@ Imports PetroExplorer
 
 ''' <summary>
 ''' Garnet form and the classification diagram. Expected values were worked out in python3 from
-''' the formulas in frmGarnet.4.vb and frmKlassDgrm.vb.
+''' the formulas in frmGarnet.CalcAndCard.vb and frmKlassDgrm.vb.
 ''' </summary>
 Public Class GarnetTests
 

@@ -1,7 +1,7 @@
 Imports PetroExplorer
 
 ''' <summary>
-''' Pyroxene form. Expected values were worked out in python3 from the formulas in frmPyr.5.vb
+''' Pyroxene form. Expected values were worked out in python3 from the formulas in frmPyr.Calc.vb
 ''' (4 cations, Fe3+ from the charge missing to 12, end-members, Klassif by Morimoto).
 ''' </summary>
 Public Class PyroxeneTests
