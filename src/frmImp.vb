@@ -79,24 +79,24 @@ Public Class frmImp
                 Me.dsImp.Dispose()
                 frmMain.tslblInfo.Text = "Аварийное завершение процедуры импорта"
                 fName = CStr(1)
-                btnGrt.Visible = False
-                btnAmf.Visible = False
-                btnPyr.Visible = False
-                btnFs.Visible = False
-                btnMic.Visible = False
-                btnNoname.Visible = False
+                HideImportButtons()
                 Exit Sub
             End Try
         Else
             strMsg = "Файл не выбран"
             MessageBox.Show(strMsg)
-            btnGrt.Visible = False
-            btnAmf.Visible = False
-            btnPyr.Visible = False
-            btnFs.Visible = False
-            btnMic.Visible = False
-            btnNoname.Visible = False
+            HideImportButtons()
         End If
+    End Sub
+
+    ''' <summary>Hides the import buttons, so that nothing can be saved without a file read.</summary>
+    Private Sub HideImportButtons()
+        btnGrt.Visible = False
+        btnAmf.Visible = False
+        btnPyr.Visible = False
+        btnFs.Visible = False
+        btnMic.Visible = False
+        btnNoname.Visible = False
     End Sub
     Private Sub txtInp_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
