@@ -136,7 +136,7 @@ Partial Public Class frmAmf
     End Sub
 
     Private Sub frmAmf_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
-        If (rsAmf.State And ObjectStateEnum.adStateOpen) <> 0 Then rsAmf.Close()
+        If rsAmf IsNot Nothing AndAlso rsAmf.State <> ObjectStateEnum.adStateClosed Then rsAmf.Close()
     End Sub
 
 

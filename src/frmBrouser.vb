@@ -314,7 +314,7 @@ Public Class frmBrouser
     End Sub
 
     Private Sub frmBrouser_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        If rsSamp IsNot Nothing AndAlso rsSamp.State = ADODB.ObjectStateEnum.adStateOpen Then rsSamp.Close()
+        If rsSamp IsNot Nothing AndAlso rsSamp.State <> ADODB.ObjectStateEnum.adStateClosed Then rsSamp.Close()
         frmMain.tsbtnSampBr.Checked = False
         frmMain.tslblInfo.Text = "Закрытие каталога образцов"
     End Sub

@@ -309,12 +309,8 @@ Public Class frmGrtPxnTerm
    End Sub
 
    Private Sub frmGrtPxnTerm_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-      If rsGarn IsNot Nothing AndAlso (rsGarn.State And ObjectStateEnum.adStateOpen) <> 0 Then
-         rsGarn.Close()
-      End If
-      If rsPyr IsNot Nothing AndAlso (rsPyr.State And ObjectStateEnum.adStateOpen) <> 0 Then
-         rsPyr.Close()
-      End If
+      If rsGarn IsNot Nothing AndAlso rsGarn.State <> ObjectStateEnum.adStateClosed Then rsGarn.Close()
+      If rsPyr IsNot Nothing AndAlso rsPyr.State <> ObjectStateEnum.adStateClosed Then rsPyr.Close()
    End Sub
 
     Private Sub btnInfo1_Click(sender As System.Object, e As System.EventArgs) Handles btnInfo1.Click

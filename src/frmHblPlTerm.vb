@@ -321,8 +321,8 @@ checkB:
     End Sub
 
     Private Sub frmHblPlTerm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
-        If rsFs IsNot Nothing AndAlso (rsFs.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then rsFs.Close()
-        If rsAmf IsNot Nothing AndAlso (rsAmf.State And ADODB.ObjectStateEnum.adStateOpen) <> 0 Then rsAmf.Close()
+        If rsFs IsNot Nothing AndAlso rsFs.State <> ADODB.ObjectStateEnum.adStateClosed Then rsFs.Close()
+        If rsAmf IsNot Nothing AndAlso rsAmf.State <> ADODB.ObjectStateEnum.adStateClosed Then rsAmf.Close()
     End Sub
 
     Private Sub btnInfo1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo1.Click
