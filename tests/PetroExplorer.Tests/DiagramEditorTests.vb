@@ -144,6 +144,7 @@ Public Class DiagramEditorTests
                  CloseAll()
              End Sub)
     End Sub
+
     <Fact>
     Public Sub FormulaIsWorkedOutLeftToRightWithTimesAndDivideFirst()
         Assert.Equal(4.0, DgrmEdit.Interpritate("8/2*2-5+1"))

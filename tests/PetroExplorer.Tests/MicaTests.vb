@@ -29,13 +29,7 @@ Public Class MicaTests
                                frm.txtF.Text, frm.txtCl.Text, frm.txtOH.Text, frm.txtAliv.Text, frm.txtAlvi.Text,
                                frm.txtXmg.Text, frm.txtXfe.Text, frm.txtXmn.Text, frm.txtXca.Text, frm.txtFlog.Text, frm.txtAnn.Text})
                  ' Without Fe2O3, Fe3+ is the charge missing to 22, Ba2+ counted: worked out by hand.
-                 oxides = {"37", "1", "9", "0", "0", "0", "18", "0,3", "16", "0,1", "1,5", "0,2", "9,8", "0", "0", "0", "0"}
-                 boxes = {frm.txtInput1, frm.txtInput2, frm.txtInput3, frm.txtInput4, frm.txtInput5, frm.txtInput6,
-                          frm.txtInput7, frm.txtInput8, frm.txtInput9, frm.txtInput10, frm.txtInput11, frm.txtInput12,
-                          frm.txtInput13, frm.txtInput14, frm.txtInput15, frm.txtInput16, frm.txtInput17}
-                 For i As Integer = 0 To 16
-                     boxes(i).Text = oxides(i)
-                 Next
+                 CalcForms.Fill(frm, "37 1 9 0 0 0 18 0,3 16 0,1 1,5 0,2 9,8 0 0 0 0")
                  frm.btnOk.PerformClick()
                  frm.btnCalc.PerformClick()
                  Assert.Equal({"0,206", "0,985"}, {frm.txtFei.Text, frm.txtFe.Text})
