@@ -312,12 +312,13 @@ Public Class frmDgrmEdit
 
         Catch ex As Exception
             ' Any failure, including one while evaluating a formula, shows the same message as an
-            ' empty result. Points added before the failure stay in Coord.
+            ' empty result. Points added before the failure stay in Coord. A failed Open leaves the
+            ' recordset closed.
             strMsg = "Недостаточно данных для расчета!"
             ' Выводим сообщение
             MessageBox.Show(strMsg, "PetroExplorer", MessageBoxButtons.OK, _
                             MessageBoxIcon.Warning)
-            DgrmEdit.rsGrafData.Close()
+            If DgrmEdit.rsGrafData.State <> ObjectStateEnum.adStateClosed Then DgrmEdit.rsGrafData.Close()
         End Try
     End Sub
     '------------------------------------------------------------------------------
@@ -437,7 +438,8 @@ Public Class frmDgrmEdit
         Dim z As Integer = 0
         Dim sCordY() As Single
         ReDim sCordY(-1)
-        ' With no points the axis runs to 1, so the frame still draws with one tick.
+        ' With no points, or all of them at 0, the axis runs to 1, so the frame still draws with
+        ' one tick.
         If Coord.Count = 0 Then
             maxY = 1
         Else
@@ -450,6 +452,7 @@ Public Class frmDgrmEdit
             Array.Sort(sCordY)
             z = UBound(sCordY)
             maxY = sCordY(z)
+            If maxY = 0 Then maxY = 1
         End If
 
         ' The tick step follows the size of the largest value: under 0.1 gives 0.01, under 1 gives
@@ -512,6 +515,7 @@ Public Class frmDgrmEdit
             Array.Sort(sCordX)
             z = UBound(sCordX)
             maxX = sCordX(z)
+            If maxX = 0 Then maxX = 1
         End If
 
         If maxX < 0.1 Then

@@ -56,6 +56,8 @@ Public Class frmKlassDgrm
     Private Sub btnSaveImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveImage.Click
 
         SaveFileDlg.Filter = "JPEG-file (*.jpg)|*.jpg"
+        ' The name is cleared so that a cancelled dialog leaves it empty and nothing is saved.
+        SaveFileDlg.FileName = ""
         SaveFileDlg.ShowDialog()
         If SaveFileDlg.FileName <> "" Then
             'Сохраняем полученную картинку:

@@ -284,8 +284,11 @@ Public Class frmMain
     Private Sub mnuDelOpt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDelOpt.Click
         ' Deletes this program's section from the registry store used by GetSetting and
         ' SaveSetting. Both names must match those used when the settings were written. Only
-        ' DefPath is reset in memory.
-        DeleteSetting("CysaNix Aplications", Application.ProductName)
+        ' DefPath is reset in memory. Before the first save, or after a reset, there is no section to
+        ' delete.
+        If GetAllSettings("CysaNix Aplications", Application.ProductName) IsNot Nothing Then
+            DeleteSetting("CysaNix Aplications", Application.ProductName)
+        End If
         DefPath = Application.StartupPath
         tslblInfo.Text = "Установки программы определены по умолчанию"
     End Sub

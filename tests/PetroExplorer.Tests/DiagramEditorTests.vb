@@ -121,6 +121,23 @@ Public Class DiagramEditorTests
                  Dim toPoint = Function(x As Double, y As Double) New Point(CInt(45 + x / 0.407 * w), CInt(45 + h - y / (0.4375 * 1.1) * h))
                  Assert.Equal(Red, PixelAt(f.pbDgrm.Image, toPoint(0.238, 6.1 / 29.5)))
                  Assert.Equal(Red, PixelAt(f.pbDgrm.Image, toPoint(0.37, 9.8 / 22.4)))
+                 ' No garnet holds K2O: both axes run to 1 and the points sit at the origin.
+                 f.txtX.Text = "K2O"
+                 f.txtY.Text = "K2O"
+                 Assert.Empty(Press(f.btnDraw))
+                 Assert.Equal(Red, PixelAt(f.pbDgrm.Image, New Point(45, 45 + h)))
+                 CloseAll()
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DrawWithTheDatabaseFileGoneWarnsAndKeepsTheForm()
+        OnUi(Sub()
+                 Dim f As frmDgrmEdit = OpenEditor()
+                 f.txtX.Text = "SiO2" : f.txtY.Text = "FeO" : f.txtZ.Text = "MgO"
+                 File.Move(DbGuide.DbPath, DbGuide.DbPath & ".gone")
+                 Assert.Equal({"PetroExplorer: Недостаточно данных для расчета!"}, Press(f.btnDraw))
+                 Assert.False(f.IsDisposed)
                  CloseAll()
              End Sub)
     End Sub

@@ -11,7 +11,7 @@ Public Class Dialogs
     ''' <summary>The captions and message texts of the dialogs seen, in order.</summary>
     Public ReadOnly Seen As New List(Of String)
 
-    ''' <summary>A file dialog gets fileName and OK; any other dialog gets the answer.</summary>
+    ''' <summary>A file dialog gets fileName and OK, or Cancel alone; any other dialog gets the answer.</summary>
     Public Sub New(Optional ByVal answer As DialogResult = DialogResult.Yes, Optional ByVal fileName As String = Nothing)
         Me.answer = answer
         Me.fileName = fileName
@@ -24,8 +24,12 @@ Public Class Dialogs
             Dim fd As FileDialog = Owner(Of FileDialog)(f)
             If fd IsNot Nothing Then
                 Seen.Add(fd.Title)
-                fd.FileName = fileName
-                f.DialogResult = DialogResult.OK
+                If answer = DialogResult.Cancel Then
+                    f.DialogResult = answer
+                Else
+                    fd.FileName = fileName
+                    f.DialogResult = DialogResult.OK
+                End If
             Else
                 Seen.Add(f.Text & ": " & MessageText(f))
                 f.DialogResult = answer

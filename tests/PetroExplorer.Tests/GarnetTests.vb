@@ -113,6 +113,12 @@ Public Class GarnetTests
                  Using img As Image = Image.FromFile(file)
                      Assert.Equal(Imaging.ImageFormat.Jpeg, img.RawFormat)
                  End Using
+                 ' A cancelled save writes nothing, not even under the last name.
+                 System.IO.File.Delete(file)
+                 Using New Dialogs(DialogResult.Cancel)
+                     d.btnSaveImage.PerformClick()
+                 End Using
+                 Assert.False(System.IO.File.Exists(file))
                  CloseAll()
              End Sub)
     End Sub

@@ -22,4 +22,18 @@ Public Class MainWindowTests
                  frm.Close()
              End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RestoreDefaultsDeletesTheSettingsAndCanBeChosenAgain()
+        OnUi(Sub()
+                 SaveSetting(DbGuide.CatApps, "PetroExplorer", "1dbf", "recent.mdb")
+                 Dim frm As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
+                 frm.Show()
+                 frm.mnuDelOpt.PerformClick()
+                 Assert.Equal("", GetSetting(DbGuide.CatApps, "PetroExplorer", "1dbf", ""))
+                 frm.mnuDelOpt.PerformClick()
+                 Assert.Equal("Установки программы определены по умолчанию", frm.tslblInfo.Text)
+                 frm.Close()
+             End Sub)
+    End Sub
 End Class
