@@ -172,7 +172,7 @@ Public Class frmMain
     End Sub
 
     Private Sub mnuDefPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDefPath.Click
-        fbdDefPath.ShowDialog()
+        If fbdDefPath.ShowDialog() <> DialogResult.OK Then Exit Sub
         DefPath = fbdDefPath.SelectedPath.ToString
         SaveINISettings()
         tslblInfo.Text = "Изменение установок программы"

@@ -24,7 +24,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub RestoreDefaultsDeletesTheSettingsAndCanBeChosenAgain()
+    Public Sub SettingsMenuRestoresDefaultsTwiceAndKeepsTheFolderOnCancel()
         OnUi(Sub()
                  SaveSetting(DbGuide.CatApps, "PetroExplorer", "1dbf", "recent.mdb")
                  Dim frm As frmMain = Global.PetroExplorer.My.MyProject.Forms.frmMain
@@ -33,6 +33,11 @@ Public Class MainWindowTests
                  Assert.Equal("", GetSetting(DbGuide.CatApps, "PetroExplorer", "1dbf", ""))
                  frm.mnuDelOpt.PerformClick()
                  Assert.Equal("Установки программы определены по умолчанию", frm.tslblInfo.Text)
+                 DbGuide.DefPath = Path.GetTempPath()
+                 Using New Dialogs(DialogResult.Cancel)
+                     frm.mnuDefPath.PerformClick()
+                 End Using
+                 Assert.Equal(Path.GetTempPath(), DbGuide.DefPath)
                  frm.Close()
              End Sub)
     End Sub
