@@ -155,25 +155,25 @@ Public Class frmGntBiTerm
 
     ' previous record
     Private Sub btnPrevGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevGrt.Click
-        rsGarn.MovePrevious()
+        If Not rsGarn.BOF Then rsGarn.MovePrevious()
         Call CurrentRecordGrt()
     End Sub
 
     ' next record
     Private Sub btnNextGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextGrt.Click
-        rsGarn.MoveNext()
+        If Not rsGarn.EOF Then rsGarn.MoveNext()
         Call CurrentRecordGrt()
     End Sub
 
     ' previous record
     Private Sub btnPrevBi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevBi.Click
-        rsMic.MovePrevious()
+        If Not rsMic.BOF Then rsMic.MovePrevious()
         Call CurrentRecordMic()
     End Sub
 
     ' next record
     Private Sub btnNextBi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextBi.Click
-        rsMic.MoveNext()
+        If Not rsMic.EOF Then rsMic.MoveNext()
         Call CurrentRecordMic()
     End Sub
 
@@ -187,6 +187,10 @@ Public Class frmGntBiTerm
         Dim P As Single
         Dim CoefK, LogK As Single
 
+        If rsGarn.BOF AndAlso rsGarn.EOF Or rsMic.BOF AndAlso rsMic.EOF Then
+            lblMist.Text = "Недостаточно данных для расчета!"
+            Exit Sub
+        End If
         ' define variables
         FeGrt = CSng(txtFeGrt.Text)
         FeBi = CSng(txtFeBi.Text)

@@ -134,21 +134,21 @@ Public Class frmGrtHblTerm
         End If
     End Sub
     Private Sub btnPrevGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevGrt.Click
-        rsGarn.MovePrevious()
+        If Not rsGarn.BOF Then rsGarn.MovePrevious()
         CurrentRecordGrt()
     End Sub
 
     Private Sub btnNextHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHbl.Click
-        rsAmf.MoveNext()
+        If Not rsAmf.EOF Then rsAmf.MoveNext()
         CurrentRecordHbl()
     End Sub
     Private Sub btnPrevHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevHbl.Click
-        rsAmf.MovePrevious()
+        If Not rsAmf.BOF Then rsAmf.MovePrevious()
         CurrentRecordHbl()
     End Sub
 
     Private Sub btnNextGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextGrt.Click
-        rsGarn.MoveNext()
+        If Not rsGarn.EOF Then rsGarn.MoveNext()
         CurrentRecordGrt()
     End Sub
 
@@ -168,6 +168,10 @@ Public Class frmGrtHblTerm
         Dim stgrt As String
         stgrt = ""
 
+        If rsGarn.BOF And rsGarn.EOF Or rsAmf.BOF And rsAmf.EOF Then
+            lblMist.Text = "Недостаточно данных для расчета!"
+            Exit Sub
+        End If
         ' CSng parses with the current culture, and an empty or non-numeric field throws here. A
         ' zero sum in a denominator below gives Infinity or NaN rather than an error, and Math.Log
         ' of zero or a negative value does the same.

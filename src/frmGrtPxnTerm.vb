@@ -179,24 +179,24 @@ Public Class frmGrtPxnTerm
    End Sub
 
    Private Sub btnPrevGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevGrt.Click
-      rsGarn.MovePrevious()
+      If Not rsGarn.BOF Then rsGarn.MovePrevious()
       CurrentRecordGrt()
    End Sub
 
    Private Sub btnNextGrt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextGrt.Click
 
-      rsGarn.MoveNext()
+      If Not rsGarn.EOF Then rsGarn.MoveNext()
       CurrentRecordGrt()
    End Sub
 
    Private Sub btnPrevCpx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevCpx.Click
 
-      rsPyr.MovePrevious()
+      If Not rsPyr.BOF Then rsPyr.MovePrevious()
       CurrentRecordPyr()
    End Sub
 
    Private Sub btnNextCpx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextCpx.Click
-      rsPyr.MoveNext()
+      If Not rsPyr.EOF Then rsPyr.MoveNext()
       CurrentRecordPyr()
    End Sub
 
@@ -212,6 +212,10 @@ Public Class frmGrtPxnTerm
       Dim K1, K2, K3, K4, K5 As Single
       Dim misvalT1, misvalT2 As Boolean
       '-------------------------------------
+      If rsGarn.BOF And rsGarn.EOF Or rsPyr.BOF And rsPyr.EOF Then
+         frmMain.tslblInfo.Text = "Недостаточно данных для расчета!"
+         Exit Sub
+      End If
       XFe_G = CType(txtFeGrt.Text, Single)
       XMn_G = CType(txtMnGrt.Text, Single)
       XMg_G = CType(txtMgGrt.Text, Single)

@@ -55,13 +55,13 @@ Public Class frmHblBar
 
     '****************************************************************************************
     Private Sub btnNextHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHbl.Click
-        rsAmf.MoveNext()
+        If Not rsAmf.EOF Then rsAmf.MoveNext()
         CurrentRecordHbl()
     End Sub
 
     '****************************************************************************************
     Private Sub btnPrevHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevHbl.Click
-        rsAmf.MovePrevious()
+        If Not rsAmf.BOF Then rsAmf.MovePrevious()
         CurrentRecordHbl()
     End Sub
     '****************************************************************************************
@@ -69,6 +69,10 @@ Public Class frmHblBar
         Dim AlT, AlVI, AlIV, AlR As Single
         Dim P1, P2, Pmid As Single
 
+        If rsAmf.BOF And rsAmf.EOF Then
+            lblMist.Text = "Недостаточно данных для расчета!"
+            Exit Sub
+        End If
         ' Text converts to Single using the current culture's decimal separator.
         AlT = txtAlHbl.Text
         AlIV = txtAlivHbl.Text

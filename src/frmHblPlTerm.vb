@@ -136,22 +136,22 @@ Public Class frmHblPlTerm
     End Sub
 
     Private Sub btnPrevHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevHbl.Click
-        rsAmf.MovePrevious()
+        If Not rsAmf.BOF Then rsAmf.MovePrevious()
         CurrentRecordHbl()
     End Sub
 
     Private Sub btnNextHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHbl.Click
-        rsAmf.MoveNext()
+        If Not rsAmf.EOF Then rsAmf.MoveNext()
         CurrentRecordHbl()
     End Sub
 
     Private Sub btnPrevPl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevPl.Click
-        rsFs.MovePrevious()
+        If Not rsFs.BOF Then rsFs.MovePrevious()
         CurrentRecordFs()
     End Sub
 
     Private Sub btnNextPl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextPl.Click
-        rsFs.MoveNext()
+        If Not rsFs.EOF Then rsFs.MoveNext()
         CurrentRecordFs()
     End Sub
 

@@ -87,22 +87,22 @@ Public Class frmPxnHblTerm
     End Sub
 
     Private Sub btnPrevHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevHbl.Click
-        rsAmf.MovePrevious()
+        If Not rsAmf.BOF Then rsAmf.MovePrevious()
         CurrentRecordHbl()
     End Sub
 
     Private Sub btnNextHbl_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextHbl.Click
-        rsAmf.MoveNext()
+        If Not rsAmf.EOF Then rsAmf.MoveNext()
         CurrentRecordHbl()
     End Sub
 
     Private Sub btnPrevCpx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrevCpx.Click
-        rsPyr.MovePrevious()
+        If Not rsPyr.BOF Then rsPyr.MovePrevious()
         CurrentRecordPyr()
     End Sub
 
     Private Sub btnNextCpx_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNextCpx.Click
-        rsPyr.MoveNext()
+        If Not rsPyr.EOF Then rsPyr.MoveNext()
         CurrentRecordPyr()
     End Sub
 
@@ -115,6 +115,10 @@ Public Class frmPxnHblTerm
         Dim FeiCpx As Single
         Dim FeCpx As Single
         Dim MgCpx As Single
+        If rsPyr.BOF And rsPyr.EOF Or rsAmf.BOF And rsAmf.EOF Then
+            lblMist.Text = "Недостаточно данных для расчета!"
+            Exit Sub
+        End If
         ' CSng throws on an empty or non-numeric field, so a record with a blank value stops the
         ' calculation here.
         FeiHbl = CSng(txtFeiHbl.Text)

@@ -156,12 +156,20 @@ Public Class SensorTests
              End Sub)
     End Sub
     <Fact>
-    Public Sub EachOpensOnADatabaseWithoutAnalyses()
+    Public Sub EachOpensPagesAndCalculatesOnADatabaseWithoutAnalyses()
         OnUi(Sub()
                  Dim main As frmMain = OpenMain(NewDbFile())
                  main.mnuGrtHblTerm.PerformClick() : main.mnuGrtCpxTerm.PerformClick() : main.mnuGrtBiTerm.PerformClick()
                  main.mnuHblPxnTerm.PerformClick() : main.mnuHblPlTerm.PerformClick() : main.tsHblBar.PerformClick()
-                 Assert.Equal(6, main.MdiChildren.Length - main.MdiChildren.OfType(Of frmBrouser)().Count())
+                 Dim sensors = main.MdiChildren.Where(Function(f) Not TypeOf f Is frmBrouser).ToList()
+                 Assert.Equal(6, sensors.Count)
+                 Dim inside As Func(Of Control, IEnumerable(Of Control)) = Nothing
+                 inside = Function(c) c.Controls.Cast(Of Control)().SelectMany(Function(k) inside(k).Concat({k}))
+                 Using New Dialogs(DialogResult.OK)
+                     For Each b As Button In sensors.SelectMany(inside).OfType(Of Button)()
+                         If b.Name Like "btnPrev*" OrElse b.Name Like "btnNext*" OrElse b.Name = "btnCalc" Then b.PerformClick()
+                     Next
+                 End Using
                  CloseAll()
              End Sub)
     End Sub
